@@ -1,0 +1,490 @@
+Partial Public Class DataSet_Sekkeisyo
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class T030DataTable
+        Inherits Global.System.Data.TypedTableBase(Of T030Row)
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event T030RowChanged As T030RowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event T030RowDeleting As T030RowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event T030RowDeleted As T030RowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Sub AddT030Row(ByVal row As T030Row)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Function AddT030Row( _
+                    ByVal B000 As Byte,  _
+                    ByVal L000 As Integer,  _
+                    ByVal L001 As Integer,  _
+                    ByVal A008 As String,  _
+                    ByVal I000 As Short,  _
+                    ByVal A010 As String,  _
+                    ByVal A011 As String,  _
+                    ByVal A012 As String,  _
+                    ByVal A013 As String,  _
+                    ByVal A015 As String,  _
+                    ByVal A016 As String,  _
+                    ByVal A017 As String,  _
+                    ByVal A020 As String,  _
+                    ByVal A021 As String,  _
+                    ByVal A022 As String,  _
+                    ByVal A023 As String,  _
+                    ByVal A024 As String,  _
+                    ByVal A025 As String,  _
+                    ByVal A026 As String,  _
+                    ByVal A027 As String,  _
+                    ByVal A028 As String,  _
+                    ByVal A029 As String,  _
+                    ByVal A030 As String,  _
+                    ByVal A031 As String,  _
+                    ByVal A032 As String,  _
+                    ByVal A033 As String,  _
+                    ByVal A034 As String,  _
+                    ByVal A035 As String,  _
+                    ByVal C010 As Decimal,  _
+                    ByVal C011 As Decimal,  _
+                    ByVal C012 As Decimal,  _
+                    ByVal C013 As Decimal,  _
+                    ByVal C014 As Decimal,  _
+                    ByVal C015 As Decimal,  _
+                    ByVal D010 As Date,  _
+                    ByVal D011 As Date,  _
+                    ByVal D012 As Date,  _
+                    ByVal D013 As Date,  _
+                    ByVal D014 As Date,  _
+                    ByVal D015 As Date,  _
+                    ByVal D016 As Date,  _
+                    ByVal D017 As Date,  _
+                    ByVal D018 As Date,  _
+                    ByVal D019 As Date,  _
+                    ByVal D020 As Date,  _
+                    ByVal E010() As Byte,  _
+                    ByVal I010 As Short,  _
+                    ByVal I011 As Short,  _
+                    ByVal I012 As Short,  _
+                    ByVal I013 As Short,  _
+                    ByVal I014 As Short,  _
+                    ByVal I015 As Short,  _
+                    ByVal L010 As Integer,  _
+                    ByVal L011 As Integer,  _
+                    ByVal L012 As Integer,  _
+                    ByVal L013 As Integer,  _
+                    ByVal L014 As Integer,  _
+                    ByVal L015 As Integer,  _
+                    ByVal L020 As Integer,  _
+                    ByVal L021 As Integer,  _
+                    ByVal L022 As Integer,  _
+                    ByVal L023 As Integer,  _
+                    ByVal L024 As Integer,  _
+                    ByVal L025 As Integer,  _
+                    ByVal M010 As String,  _
+                    ByVal M011 As String,  _
+                    ByVal M012 As String,  _
+                    ByVal M013 As String,  _
+                    ByVal M014 As String,  _
+                    ByVal M015 As String,  _
+                    ByVal Y010 As Boolean,  _
+                    ByVal Y011 As Boolean,  _
+                    ByVal Y012 As Boolean,  _
+                    ByVal Y013 As Boolean,  _
+                    ByVal M900 As String,  _
+                    ByVal I016 As Short,  _
+                    ByVal I017 As Short,  _
+                    ByVal I018 As Short,  _
+                    ByVal I019 As Short,  _
+                    ByVal L026 As Integer,  _
+                    ByVal L027 As Integer,  _
+                    ByVal L028 As Integer,  _
+                    ByVal L029 As Integer) As T030Row
+            Dim rowT030Row As T030Row = CType(Me.NewRow,T030Row)
+            Dim columnValuesArray() As Object = New Object() {B000, L000, L001, A008, I000, A010, A011, A012, A013, A015, A016, A017, A020, A021, A022, A023, A024, A025, A026, A027, A028, A029, A030, A031, A032, A033, A034, A035, C010, C011, C012, C013, C014, C015, D010, D011, D012, D013, D014, D015, D016, D017, D018, D019, D020, E010, I010, I011, I012, I013, I014, I015, L010, L011, L012, L013, L014, L015, L020, L021, L022, L023, L024, L025, M010, M011, M012, M013, M014, M015, Y010, Y011, Y012, Y013, M900, I016, I017, I018, I019, L026, L027, L028, L029}
+            rowT030Row.ItemArray = columnValuesArray
+            Me.Rows.Add(rowT030Row)
+            Return rowT030Row
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function FindByL000(ByVal L000 As Integer) As T030Row
+            Return CType(Me.Rows.Find(New Object() {L000}),T030Row)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As T030DataTable = CType(MyBase.Clone,T030DataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New T030DataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnB000 = MyBase.Columns("B000")
+            Me.columnL000 = MyBase.Columns("L000")
+            Me.columnL001 = MyBase.Columns("L001")
+            Me.columnA008 = MyBase.Columns("A008")
+            Me.columnI000 = MyBase.Columns("I000")
+            Me.columnA010 = MyBase.Columns("A010")
+            Me.columnA011 = MyBase.Columns("A011")
+            Me.columnA012 = MyBase.Columns("A012")
+            Me.columnA013 = MyBase.Columns("A013")
+            Me.columnA015 = MyBase.Columns("A015")
+            Me.columnA016 = MyBase.Columns("A016")
+            Me.columnA017 = MyBase.Columns("A017")
+            Me.columnA020 = MyBase.Columns("A020")
+            Me.columnA021 = MyBase.Columns("A021")
+            Me.columnA022 = MyBase.Columns("A022")
+            Me.columnA023 = MyBase.Columns("A023")
+            Me.columnA024 = MyBase.Columns("A024")
+            Me.columnA025 = MyBase.Columns("A025")
+            Me.columnA026 = MyBase.Columns("A026")
+            Me.columnA027 = MyBase.Columns("A027")
+            Me.columnA028 = MyBase.Columns("A028")
+            Me.columnA029 = MyBase.Columns("A029")
+            Me.columnA030 = MyBase.Columns("A030")
+            Me.columnA031 = MyBase.Columns("A031")
+            Me.columnA032 = MyBase.Columns("A032")
+            Me.columnA033 = MyBase.Columns("A033")
+            Me.columnA034 = MyBase.Columns("A034")
+            Me.columnA035 = MyBase.Columns("A035")
+            Me.columnC010 = MyBase.Columns("C010")
+            Me.columnC011 = MyBase.Columns("C011")
+            Me.columnC012 = MyBase.Columns("C012")
+            Me.columnC013 = MyBase.Columns("C013")
+            Me.columnC014 = MyBase.Columns("C014")
+            Me.columnC015 = MyBase.Columns("C015")
+            Me.columnD010 = MyBase.Columns("D010")
+            Me.columnD011 = MyBase.Columns("D011")
+            Me.columnD012 = MyBase.Columns("D012")
+            Me.columnD013 = MyBase.Columns("D013")
+            Me.columnD014 = MyBase.Columns("D014")
+            Me.columnD015 = MyBase.Columns("D015")
+            Me.columnD016 = MyBase.Columns("D016")
+            Me.columnD017 = MyBase.Columns("D017")
+            Me.columnD018 = MyBase.Columns("D018")
+            Me.columnD019 = MyBase.Columns("D019")
+            Me.columnD020 = MyBase.Columns("D020")
+            Me.columnE010 = MyBase.Columns("E010")
+            Me.columnI010 = MyBase.Columns("I010")
+            Me.columnI011 = MyBase.Columns("I011")
+            Me.columnI012 = MyBase.Columns("I012")
+            Me.columnI013 = MyBase.Columns("I013")
+            Me.columnI014 = MyBase.Columns("I014")
+            Me.columnI015 = MyBase.Columns("I015")
+            Me.columnL010 = MyBase.Columns("L010")
+            Me.columnL011 = MyBase.Columns("L011")
+            Me.columnL012 = MyBase.Columns("L012")
+            Me.columnL013 = MyBase.Columns("L013")
+            Me.columnL014 = MyBase.Columns("L014")
+            Me.columnL015 = MyBase.Columns("L015")
+            Me.columnL020 = MyBase.Columns("L020")
+            Me.columnL021 = MyBase.Columns("L021")
+            Me.columnL022 = MyBase.Columns("L022")
+            Me.columnL023 = MyBase.Columns("L023")
+            Me.columnL024 = MyBase.Columns("L024")
+            Me.columnL025 = MyBase.Columns("L025")
+            Me.columnM010 = MyBase.Columns("M010")
+            Me.columnM011 = MyBase.Columns("M011")
+            Me.columnM012 = MyBase.Columns("M012")
+            Me.columnM013 = MyBase.Columns("M013")
+            Me.columnM014 = MyBase.Columns("M014")
+            Me.columnM015 = MyBase.Columns("M015")
+            Me.columnY010 = MyBase.Columns("Y010")
+            Me.columnY011 = MyBase.Columns("Y011")
+            Me.columnY012 = MyBase.Columns("Y012")
+            Me.columnY013 = MyBase.Columns("Y013")
+            Me.columnM900 = MyBase.Columns("M900")
+            Me.columnI016 = MyBase.Columns("I016")
+            Me.columnI017 = MyBase.Columns("I017")
+            Me.columnI018 = MyBase.Columns("I018")
+            Me.columnI019 = MyBase.Columns("I019")
+            Me.columnL026 = MyBase.Columns("L026")
+            Me.columnL027 = MyBase.Columns("L027")
+            Me.columnL028 = MyBase.Columns("L028")
+            Me.columnL029 = MyBase.Columns("L029")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnB000 = New Global.System.Data.DataColumn("B000", GetType(Byte), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnB000)
+            Me.columnL000 = New Global.System.Data.DataColumn("L000", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL000)
+            Me.columnL001 = New Global.System.Data.DataColumn("L001", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL001)
+            Me.columnA008 = New Global.System.Data.DataColumn("A008", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA008)
+            Me.columnI000 = New Global.System.Data.DataColumn("I000", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnI000)
+            Me.columnA010 = New Global.System.Data.DataColumn("A010", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA010)
+            Me.columnA011 = New Global.System.Data.DataColumn("A011", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA011)
+            Me.columnA012 = New Global.System.Data.DataColumn("A012", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA012)
+            Me.columnA013 = New Global.System.Data.DataColumn("A013", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA013)
+            Me.columnA015 = New Global.System.Data.DataColumn("A015", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA015)
+            Me.columnA016 = New Global.System.Data.DataColumn("A016", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA016)
+            Me.columnA017 = New Global.System.Data.DataColumn("A017", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA017)
+            Me.columnA020 = New Global.System.Data.DataColumn("A020", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA020)
+            Me.columnA021 = New Global.System.Data.DataColumn("A021", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA021)
+            Me.columnA022 = New Global.System.Data.DataColumn("A022", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA022)
+            Me.columnA023 = New Global.System.Data.DataColumn("A023", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA023)
+            Me.columnA024 = New Global.System.Data.DataColumn("A024", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA024)
+            Me.columnA025 = New Global.System.Data.DataColumn("A025", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA025)
+            Me.columnA026 = New Global.System.Data.DataColumn("A026", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA026)
+            Me.columnA027 = New Global.System.Data.DataColumn("A027", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA027)
+            Me.columnA028 = New Global.System.Data.DataColumn("A028", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA028)
+            Me.columnA029 = New Global.System.Data.DataColumn("A029", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA029)
+            Me.columnA030 = New Global.System.Data.DataColumn("A030", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA030)
+            Me.columnA031 = New Global.System.Data.DataColumn("A031", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA031)
+            Me.columnA032 = New Global.System.Data.DataColumn("A032", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA032)
+            Me.columnA033 = New Global.System.Data.DataColumn("A033", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA033)
+            Me.columnA034 = New Global.System.Data.DataColumn("A034", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA034)
+            Me.columnA035 = New Global.System.Data.DataColumn("A035", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA035)
+            Me.columnC010 = New Global.System.Data.DataColumn("C010", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnC010)
+            Me.columnC011 = New Global.System.Data.DataColumn("C011", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnC011)
+            Me.columnC012 = New Global.System.Data.DataColumn("C012", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnC012)
+            Me.columnC013 = New Global.System.Data.DataColumn("C013", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnC013)
+            Me.columnC014 = New Global.System.Data.DataColumn("C014", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnC014)
+            Me.columnC015 = New Global.System.Data.DataColumn("C015", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnC015)
+            Me.columnD010 = New Global.System.Data.DataColumn("D010", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnD010)
+            Me.columnD011 = New Global.System.Data.DataColumn("D011", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnD011)
+            Me.columnD012 = New Global.System.Data.DataColumn("D012", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnD012)
+            Me.columnD013 = New Global.System.Data.DataColumn("D013", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnD013)
+            Me.columnD014 = New Global.System.Data.DataColumn("D014", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnD014)
+            Me.columnD015 = New Global.System.Data.DataColumn("D015", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnD015)
+            Me.columnD016 = New Global.System.Data.DataColumn("D016", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnD016)
+            Me.columnD017 = New Global.System.Data.DataColumn("D017", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnD017)
+            Me.columnD018 = New Global.System.Data.DataColumn("D018", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnD018)
+            Me.columnD019 = New Global.System.Data.DataColumn("D019", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnD019)
+            Me.columnD020 = New Global.System.Data.DataColumn("D020", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnD020)
+            Me.columnE010 = New Global.System.Data.DataColumn("E010", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnE010)
+            Me.columnI010 = New Global.System.Data.DataColumn("I010", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnI010)
+            Me.columnI011 = New Global.System.Data.DataColumn("I011", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnI011)
+            Me.columnI012 = New Global.System.Data.DataColumn("I012", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnI012)
+            Me.columnI013 = New Global.System.Data.DataColumn("I013", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnI013)
+            Me.columnI014 = New Global.System.Data.DataColumn("I014", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnI014)
+            Me.columnI015 = New Global.System.Data.DataColumn("I015", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnI015)
+            Me.columnL010 = New Global.System.Data.DataColumn("L010", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL010)
+            Me.columnL011 = New Global.System.Data.DataColumn("L011", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL011)
+            Me.columnL012 = New Global.System.Data.DataColumn("L012", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL012)
+            Me.columnL013 = New Global.System.Data.DataColumn("L013", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL013)
+            Me.columnL014 = New Global.System.Data.DataColumn("L014", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL014)
+            Me.columnL015 = New Global.System.Data.DataColumn("L015", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL015)
+            Me.columnL020 = New Global.System.Data.DataColumn("L020", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL020)
+            Me.columnL021 = New Global.System.Data.DataColumn("L021", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL021)
+            Me.columnL022 = New Global.System.Data.DataColumn("L022", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL022)
+            Me.columnL023 = New Global.System.Data.DataColumn("L023", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL023)
+            Me.columnL024 = New Global.System.Data.DataColumn("L024", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL024)
+            Me.columnL025 = New Global.System.Data.DataColumn("L025", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL025)
+            Me.columnM010 = New Global.System.Data.DataColumn("M010", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnM010)
+            Me.columnM011 = New Global.System.Data.DataColumn("M011", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnM011)
+            Me.columnM012 = New Global.System.Data.DataColumn("M012", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnM012)
+            Me.columnM013 = New Global.System.Data.DataColumn("M013", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnM013)
+            Me.columnM014 = New Global.System.Data.DataColumn("M014", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnM014)
+            Me.columnM015 = New Global.System.Data.DataColumn("M015", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnM015)
+            Me.columnY010 = New Global.System.Data.DataColumn("Y010", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnY010)
+            Me.columnY011 = New Global.System.Data.DataColumn("Y011", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnY011)
+            Me.columnY012 = New Global.System.Data.DataColumn("Y012", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnY012)
+            Me.columnY013 = New Global.System.Data.DataColumn("Y013", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnY013)
+            Me.columnM900 = New Global.System.Data.DataColumn("M900", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnM900)
+            Me.columnI016 = New Global.System.Data.DataColumn("I016", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnI016)
+            Me.columnI017 = New Global.System.Data.DataColumn("I017", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnI017)
+            Me.columnI018 = New Global.System.Data.DataColumn("I018", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnI018)
+            Me.columnI019 = New Global.System.Data.DataColumn("I019", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnI019)
+            Me.columnL026 = New Global.System.Data.DataColumn("L026", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL026)
+            Me.columnL027 = New Global.System.Data.DataColumn("L027", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL027)
+            Me.columnL028 = New Global.System.Data.DataColumn("L028", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL028)
+            Me.columnL029 = New Global.System.Data.DataColumn("L029", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL029)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnL000}, true))
+            Me.columnL000.AllowDBNull = false
+            Me.columnL000.Unique = true
+            Me.columnA008.MaxLength = 40
+            Me.columnA010.MaxLength = 20
+            Me.columnA011.MaxLength = 20
+            Me.columnA012.MaxLength = 20
+            Me.columnA013.MaxLength = 20
+            Me.columnA015.MaxLength = 20
+            Me.columnA016.MaxLength = 20
+            Me.columnA017.MaxLength = 20
+            Me.columnA020.MaxLength = 100
+            Me.columnA021.MaxLength = 100
+            Me.columnA022.MaxLength = 100
+            Me.columnA023.MaxLength = 100
+            Me.columnA024.MaxLength = 100
+            Me.columnA025.MaxLength = 50
+            Me.columnA026.MaxLength = 50
+            Me.columnA027.MaxLength = 10
+            Me.columnA028.MaxLength = 10
+            Me.columnA029.MaxLength = 20
+            Me.columnA030.MaxLength = 50
+            Me.columnA031.MaxLength = 255
+            Me.columnA032.MaxLength = 50
+            Me.columnA033.MaxLength = 50
+            Me.columnA034.MaxLength = 50
+            Me.columnA035.MaxLength = 50
+            Me.columnM010.MaxLength = 536870910
+            Me.columnM011.MaxLength = 536870910
+            Me.columnM012.MaxLength = 536870910
+            Me.columnM013.MaxLength = 536870910
+            Me.columnM014.MaxLength = 536870910
+            Me.columnM015.MaxLength = 536870910
+            Me.columnM900.MaxLength = 536870910
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function NewT030Row() As T030Row
+            Return CType(Me.NewRow,T030Row)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New T030Row(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(T030Row)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.T030RowChangedEvent) Is Nothing) Then
+                RaiseEvent T030RowChanged(Me, New T030RowChangeEvent(CType(e.Row,T030Row), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.T030RowChangingEvent) Is Nothing) Then
+                RaiseEvent T030RowChanging(Me, New T030RowChangeEvent(CType(e.Row,T030Row), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.T030RowDeletedEvent) Is Nothing) Then
+                RaiseEvent T030RowDeleted(Me, New T030RowChangeEvent(CType(e.Row,T030Row), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.T030RowDeletingEvent) Is Nothing) Then
+                RaiseEvent T030RowDeleting(Me, New T030RowChangeEvent(CType(e.Row,T030Row), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub RemoveT030Row(ByVal row As T030Row)
+            Me.Rows.Remove(row)
+        End Sub
+        
+    End Class
+    
+End Class

@@ -1,0 +1,222 @@
+Imports System.Data.OleDb
+Imports System.Windows
+Imports System.Windows.Controls.Primitives
+Imports DORVEVIA.Sentaku.設定クラス
+Imports SkClasses
+Imports SkClasses.Common
+Imports SkClasses.WPF
+Imports SkClasses.WPF.Search
+Imports SkClasses.WPF.Search.Classes
+Imports SkClasses.WPF.Search.ViewModels
+Imports SkClasses.WPF.Windows
+
+Imports System.Windows.Controls
+Imports System.Windows.Shapes
+
+
+Partial Public Class ItiranhyoListView
+    Inherits System.Windows.Window
+
+    Public _selected_T_ItiranhyoList As List(Of T_ItiranhyoList)
+    '外部連携 パラメータ
+    '起動モード
+    '=1:部分・継手 
+    '府庁情報バージョン=0：H22, バージョン=1：H25
+    '設計書№
+    '数量№
+    '明細№ 代価表№
+    '設計書格納フォルダ===================================
+
+#Region "パラメータ Mode"
+
+#End Region
+
+    Private _Loaded As Boolean
+    Private _defultConfigSource() As skClasses.WPF.Gakusyu.ControlPropertyConfig
+    Private _SelectIDs() As Integer
+    'コピーモード——————————————————————————————————————————————————————
+    Private _CopyMode As String
+    'コントロール変更のイベントを実装する。
+    Private _dtStart As DateTime
+    Private _DataViewSourceALL_Orignal As IEnumerable(Of T_ItiranhyoList)
+
+#Region "コマンド 印刷処理 ====================================================================="
+
+    ''' <summary>
+    ''' Shared means every window instance uses this one command object. The enabled state and
+    ''' action come from each window's own handlers above.
+    ''' </summary>
+    Public Shared PrintOutCommand As New RoutedCommand
+#End Region
+
+    ''' <summary>
+    ''' Stores the row exactly as passed, with no check. Passing Nothing clears it.
+    ''' </summary>
+    Public Sub LinkMotoSet(ByVal LinkMoto As T_ItiranhyoList)
+        _wT_ItiranhyoList_LinkMoto = LinkMoto
+    End Sub
+
+    ''' <summary>
+    ''' Printing is allowed only when the print button is shown and the grid holds a valid row. Any
+    ''' failure here leaves the command disabled, because WPF re-runs this check often and an
+    ''' exception would otherwise recur each time.
+    ''' </summary>
+    Private Sub CanPrintOutExecute(ByVal sender As Object, ByVal e As System.Windows.Input.CanExecuteRoutedEventArgs)
+
+        Try
+
+            ' IsVisible is False while the window is not shown or the button is hidden or
+            ' collapsed. That blocks the command shortcut as well as the button itself.
+            If btnOutPut.IsVisible = True Then
+
+                If ItiranDataGrid.Items Is Nothing Then
+                    e.CanExecute = False
+                ElseIf ItiranDataGrid.Items.Count > 0 Then
+
+                    '１件のみの場合
+                    If ItiranDataGrid.Items.Count = 1 Then
+
+                        ' TryCast yields Nothing for an item of any other type, such as a non-data
+                        ' placeholder row. That case is treated as having nothing to print.
+                        Dim wT_ItiranhyoList As T_ItiranhyoList =
+                            TryCast(ItiranDataGrid.Items(0), T_ItiranhyoList)
+
+                        If wT_ItiranhyoList Is Nothing Then
+                            e.CanExecute = False
+                        ElseIf wT_ItiranhyoList.L001 < 0 Then
+                            e.CanExecute = False
+                        Else
+                            e.CanExecute = True
+                        End If
+                    Else
+
+                        e.CanExecute = True
+                    End If
+                Else
+                    e.CanExecute = False
+                End If
+
+            Else
+                e.CanExecute = False
+            End If
+
+        Catch ex As Exception
+            ' Fails closed: any error while reading the grid disables printing instead of
+            ' propagating.
+            e.CanExecute = False
+        End Try
+
+    End Sub
+
+    ''' <summary>
+    ''' Sends command execution through the same code path as a button click. Shortcut or command
+    ''' invocation then behaves exactly like pressing btnOutPut.
+    ''' </summary>
+    Private Sub PrintOutCommandExecute(ByVal sender As Object, ByVal e As System.Windows.Input.ExecutedRoutedEventArgs)
+        ' The sender is always btnOutPut, whatever raised the command. The event args carry the
+        ' command's routed event, not Button.ClickEvent, so the click handler must not rely on
+        ' which event fired.
+        btnOutPut_Click(btnOutPut, New RoutedEventArgs(e.RoutedEvent, e.Source))
+    End Sub
+
+    Private disposedValue As Boolean
+
+    Friend WithEvents LayoutRoot As Grid
+    Friend WithEvents Grid_Header As Grid
+    Friend WithEvents Border7 As Border
+    Friend WithEvents TextBlock_Setumei00 As TextBlock
+    Friend WithEvents TextBlock_Setumei01 As TextBlock
+    Friend WithEvents imgLink As Image
+    Friend WithEvents btnLink_ToolTip As TextBlock
+    Friend WithEvents imgCopy As Image
+    Friend WithEvents btnCopy_ToolTip As TextBlock
+    Friend WithEvents imgJump As Image
+    Friend WithEvents EllipseOK As Ellipse
+    Friend WithEvents btnOK_Text As System.Windows.Documents.Run
+    Friend WithEvents btnSaiKeisan As Button
+    Friend WithEvents btnSaiKeisan_Text As System.Windows.Documents.Run
+    Friend WithEvents [stop] As Grid
+    Friend WithEvents txbStop As TextBlock
+    Friend WithEvents btnStop_Text As System.Windows.Documents.Run
+    Friend WithEvents imgPrint As Image
+    Friend WithEvents btnPrint_ToolTip As TextBlock
+    Friend WithEvents help As Grid
+    Friend WithEvents Grid_詳細設定 As Grid
+    Friend WithEvents chksyosai As CheckBox
+    Friend WithEvents grdSyosaiMain As Grid
+    Friend WithEvents Border9 As Border
+    Friend WithEvents Border4 As Border
+    Friend WithEvents Border5 As Border
+    Friend WithEvents Border6 As Border
+    Friend WithEvents Border8 As Border
+    Friend WithEvents No0 As Grid
+    Friend WithEvents cmbKouji As ComboBox
+    Friend WithEvents btnKouji As Button
+    Friend WithEvents TextBlock_Setumei0 As TextBlock
+    Friend WithEvents No1 As Grid
+    Friend WithEvents imgNumber1 As Grid
+    Friend WithEvents TextBlock_Setumei1 As TextBlock
+    Friend WithEvents imgHelp1 As Grid
+    Friend WithEvents imgHelp1_ToolTip As TextBlock
+    Friend WithEvents cmbKojihimei As ComboBox
+    Friend WithEvents imgNumber2 As Grid
+    Friend WithEvents imgNumber4 As Grid
+    Friend WithEvents TextBlock_Setumei2 As TextBlock
+    Friend WithEvents imgHelp2 As Grid
+    Friend WithEvents imgHelp2_ToolTip As TextBlock
+    Friend WithEvents lblUtiwake As Label
+    Friend WithEvents cmbLevel As ComboBox
+    Friend WithEvents chkSekoP As CheckBox
+    Friend WithEvents TextBlock1 As TextBlock
+    Friend WithEvents No3 As Grid
+    Friend WithEvents imgNumber3 As Grid
+    Friend WithEvents txtNum3 As System.Windows.Documents.Run
+    Friend WithEvents imgNumber3_2 As Grid
+    Friend WithEvents Run_全リンクCheckラベル As System.Windows.Documents.Run
+    Friend WithEvents TextBlock_Setumei3 As TextBlock
+    Friend WithEvents imgHelp3 As Grid
+    Friend WithEvents imgHelp3_ToolTip As TextBlock
+    Friend WithEvents stpCopyLink As StackPanel
+    Friend WithEvents Grid_GroupAndKensaku As Grid
+    Friend WithEvents RowDefinition_Group As RowDefinition
+    Friend WithEvents chkLinkGroup As CheckBox
+    Friend WithEvents btnSearch As Button
+    Friend WithEvents SearchUserControl1 As SkClasses.WPF.Search.Views.SearchUserControl
+    Friend WithEvents Border1 As Border
+    Friend WithEvents Border2 As Border
+    Friend WithEvents TextBlock2 As TextBlock
+    Friend WithEvents grdMeisai As Grid
+    Friend WithEvents ColumnDefinition_MeisaiKaiso As ColumnDefinition
+    Friend WithEvents txbRetusetumei As TextBlock
+    Friend WithEvents lbl_Count As Label
+    Friend WithEvents chkIsFilterVisible As CheckBox
+    Friend WithEvents lblKen As Label
+    Friend WithEvents ExTreeViewKaiso As SkClasses.WPF.Windows.Controls.ExTreeView
+    Friend WithEvents GridSplitter_MeisaiKaiso As GridSplitter
+    Friend WithEvents 選択2 As DataGridCheckBoxColumn
+    Friend WithEvents 選択1 As DataGridCheckBoxColumn
+    Friend WithEvents L002Column As DataGridTextColumn
+    Friend WithEvents 区分文字Column As DataGridTextColumn
+    Friend WithEvents 明細種類Column As DataGridTextColumn
+    Friend WithEvents A000Column As DataGridTextColumn
+    Friend WithEvents 付替コードColumn As DataGridTextColumn
+    Friend WithEvents C012Column As DataGridTextColumn
+    Friend WithEvents 総括数量Column As DataGridTextColumn
+    Friend WithEvents 数量率Column As DataGridTextColumn
+    Friend WithEvents I010Column As DataGridTextColumn
+    Friend WithEvents L010Column As DataGridTextColumn
+    Friend WithEvents 単価率Column As DataGridTextColumn
+    Friend WithEvents 単価率後Column As DataGridTextColumn
+    Friend WithEvents L011Column As DataGridTextColumn
+    Friend WithEvents 階層文字列Column As DataGridTemplateColumn
+    Friend WithEvents リンクグループ As DataGridTextColumn
+    Friend WithEvents リンクIDComboBoxColumn As DataGridComboBoxColumn
+    Friend WithEvents 条件DataGridColumn As DataGridTextColumn
+    Friend WithEvents 親コードDataGridColumn As DataGridTextColumn
+    Friend WithEvents No4 As Grid
+    Friend WithEvents TextBlock_Setumei4 As TextBlock
+    Friend WithEvents stpCopyLink2 As StackPanel
+    Friend WithEvents chkLinkALL2 As CheckBox
+    Friend WithEvents chkCopyALL2 As CheckBox
+
+End Class
