@@ -1,6 +1,8 @@
 Option Strict On
 Option Explicit On
 
+Namespace My
+
 <Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute(), _
  Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.VisualStudio.Editors.SettingsDesigner.SettingsSingleFileGenerator", "15.9.0.0"), _
  Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)> _
@@ -89,3 +91,16 @@ Partial Friend NotInheritable Class MySettings
         End Get
     End Property
 End Class
+
+    ''' <summary>
+    ''' My.Settings: the one settings instance that the code reads.
+    ''' </summary>
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _
+    Friend Module MySettingsProperty
+        Friend ReadOnly Property Settings() As Global.DORVEVIA.Sentaku.My.MySettings
+            Get
+                Return Global.DORVEVIA.Sentaku.My.MySettings.Default
+            End Get
+        End Property
+    End Module
+End Namespace

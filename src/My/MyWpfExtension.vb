@@ -146,4 +146,16 @@ Namespace My
     End Module
 End Namespace
 
+Partial Class Application
+    ''' <summary>
+    ''' My.Application.Info: the product name, version and folder of this assembly. Shared, so it
+    ''' also answers when a host calls in through COM and no WPF application is running.
+    ''' </summary>
+    Friend Shared ReadOnly Property Info() As Global.Microsoft.VisualBasic.ApplicationServices.AssemblyInfo
+        Get
+            Return New Global.Microsoft.VisualBasic.ApplicationServices.AssemblyInfo(GetType(Application).Assembly)
+        End Get
+    End Property
+End Class
+
 #End If
