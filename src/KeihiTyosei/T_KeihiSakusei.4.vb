@@ -492,7 +492,7 @@ Partial Public Class T_KeihiSakusei
     ''' 設計書金額データ(単価契約のみ)取得
     ''' </summary>
     ''' <param name="tblT042"></param>
-    ''' <param name="dicData">Dictionary(L005.key,数量)</param>
+    ''' <param name="dicData">Dictionary(A011.key,数量)</param>
     Private Sub SekkeisyoKingakuDataSyori(ByVal tblT042 As DataSet_Sekkeisyo.T042DataTable, ByVal dicData As Dictionary(Of String, Decimal))
 
         ' Does nothing when either argument is Nothing.
@@ -501,7 +501,7 @@ Partial Public Class T_KeihiSakusei
                 ' The keys are copied first because setting a value through the indexer while
                 ' enumerating Keys throws on .NET Framework.
                 For Each key In .Keys.ToList()
-                    Dim rowT042 As DataSet_Sekkeisyo.T042Row = (From row In tblT042 Where row.L005 = key).FirstOrDefault
+                    Dim rowT042 As DataSet_Sekkeisyo.T042Row = (From row In tblT042 Where row.A011 = key).FirstOrDefault
                     If Not rowT042 Is Nothing Then
                         If Not rowT042.IsA010Null Then
                             Dim dec As Decimal

@@ -159,9 +159,8 @@ Namespace KeihiTyosei
 
             Dim dr = (From dr000 In tblT000
                                Join dr040 In tblT040 On dr000.L002 Equals dr040.L002
-                               Where dr000.ROW_NO = 1 AndAlso
-                                     dr040.L001 = intL001 AndAlso
-                                     dr040.L004 = intL004 AndAlso
+                               Where dr040.L001 = intL001 AndAlso
+                                     dr000.L004 = intL004 AndAlso
                                      GetT040名称(dr040) = strKeihiMei
                                Select dr000.L002).ToArray
 
@@ -235,9 +234,8 @@ Namespace KeihiTyosei
 
             Dim dr = (From dr000 In tblT000
                            Join dr040 In tblT040 On dr000.L002 Equals dr040.L002
-                           Where dr000.ROW_NO = 1 AndAlso
-                                 dr040.L001 = intL001 AndAlso
-                                 dr040.L004 = intL004 AndAlso
+                           Where dr040.L001 = intL001 AndAlso
+                                 dr000.L004 = intL004 AndAlso
                                  Not dr000.IsK079Null() AndAlso
                                  dr000.K079 > 0 AndAlso
                                  astrKeihiMei.Contains(

@@ -425,9 +425,9 @@ Namespace KeihiTyosei
                                         ByRef lstKeihi As List(Of T_Keihi))
 
             'レベル順にセットした費用データを検索
-            Dim dt = From dr000 In tblT000 Join dr040 In tblT040 On dr000.L002 Equals dr040.L002 Where dr000.L011 = StartID Order By dr000.L003
+            Dim dt = From dr000 In tblT000 Join dr040 In tblT040 On dr000.L002 Equals dr040.L002 Where dr000.L004 = StartID Order By dr000.L003
 
-            ' T000 holds the tree: L011 is the parent key and L002 is the row's own key. T000 is
+            ' T000 holds the tree: L004 is the parent key and L002 is the row's own key. T000 is
             ' inner-joined to T040 on L002, so a T000 row with no matching T040 row is dropped
             ' together with all its descendants. Unlike the other overloads, StartID 0 gets no
             ' special case here.
@@ -436,7 +436,7 @@ Namespace KeihiTyosei
 
 
                 lstKeihi.Add(newMeisai)
-                ' The children of this item are the T000 rows whose L011 equals its L002.
+                ' The children of this item are the T000 rows whose L004 equals its L002.
                 Dim intID As Integer = dr.dr000.L002
                 KaisoSortedKeihiData(intID, intLevel + 1, newMeisai, tblT040, tblT000, lstKeihi)   '再帰処理
                 If ParentMeisai IsNot Nothing Then
