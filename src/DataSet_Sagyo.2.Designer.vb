@@ -449,6 +449,7 @@ Partial Public Class DataSet_Sagyo
             Me.columnA012 = MyBase.Columns("A012")
             Me.columnA015 = MyBase.Columns("A015")
             Me.columnI046 = MyBase.Columns("I046")
+            Me.column有効行 = MyBase.Columns("有効行")
         End Sub
         
     End Class

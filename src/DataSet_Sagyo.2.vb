@@ -629,7 +629,7 @@ Partial Public Class DataSet_Sagyo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>
-        Public Sub AddU042Row(row As U042Row)
+        Public Overloads Sub AddU042Row(row As U042Row)
             ' The row must be a detached row made by this table. A row that already belongs to a
             ' table is rejected. A duplicate or null key raises a constraint error, and the row is
             ' not added.

@@ -260,6 +260,8 @@ Partial Public Class DataSet_Sagyo
             MyBase.Columns.Add(Me.columnA015)
             Me.columnI046 = New Global.System.Data.DataColumn("I046", GetType(System.Int16), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnI046)
+            Me.column有効行 = New Global.System.Data.DataColumn("有効行", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column有効行)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnL000, Me.columnL001, Me.columnL002}, true))
             Me.columnL000.AllowDBNull = false
             Me.columnL001.AllowDBNull = false

@@ -223,6 +223,8 @@ Partial Public Class DataSet_Sagyo
             Me.columnL007 = MyBase.Columns("L007")
             Me.columnL008 = MyBase.Columns("L008")
             Me.columnI006 = MyBase.Columns("I006")
+            Me.columnK079 = MyBase.Columns("K079")
+            Me.column有効行 = MyBase.Columns("有効行")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -262,6 +264,10 @@ Partial Public Class DataSet_Sagyo
             MyBase.Columns.Add(Me.columnL008)
             Me.columnI006 = New Global.System.Data.DataColumn("I006", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnI006)
+            Me.columnK079 = New Global.System.Data.DataColumn("K079", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnK079)
+            Me.column有効行 = New Global.System.Data.DataColumn("有効行", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column有効行)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnL000, Me.columnL001, Me.columnL002}, true))
             Me.columnL000.AllowDBNull = false
             Me.columnL001.AllowDBNull = false

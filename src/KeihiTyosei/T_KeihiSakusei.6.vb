@@ -10,9 +10,9 @@ Namespace KeihiTyosei
     Partial Public Class T_KeihiSakusei
 
         ''' <summary>
-        ''' Finds the L002 of the root row (ROW_NO 1) for the expense item whose display name equals
-        ''' strKeihiMei under L001/L004. Returns 0 when either table is Nothing or nothing matches,
-        ''' so callers must treat 0 as "not found".
+        ''' Finds the L002 of the root row (the row under parent L004) for the expense item whose
+        ''' display name equals strKeihiMei under L001/L004. Returns 0 when either table is Nothing
+        ''' or nothing matches, so callers must treat 0 as "not found".
         ''' </summary>
         Private Function GetKeihiTyoseiMeisaiRootL002( _
             ByVal intL001 As Integer _
@@ -32,9 +32,8 @@ Namespace KeihiTyosei
             ' name. When several rows match, the first one in join order wins.
             Dim dr = (From dr000 In tblU000
                                Join dr040 In tblU040 On dr000.L002 Equals dr040.L002
-                               Where dr000.ROW_NO = 1 AndAlso
-                                     dr040.L001 = intL001 AndAlso
-                                     dr040.L004 = intL004 AndAlso
+                               Where dr040.L001 = intL001 AndAlso
+                                     dr000.L004 = intL004 AndAlso
                                      GetT040名称(dr040) = strKeihiMei
                                Select dr000.L002).ToArray
 
@@ -198,9 +197,8 @@ Namespace KeihiTyosei
             ' null column. AndAlso makes sure that read is skipped.
             Dim dr = (From dr000 In tblU000
                            Join dr040 In tblU040 On dr000.L002 Equals dr040.L002
-                           Where dr000.ROW_NO = 1 AndAlso
-                                 dr040.L001 = intL001 AndAlso
-                                 dr040.L004 = intL004 AndAlso
+                           Where dr040.L001 = intL001 AndAlso
+                                 dr000.L004 = intL004 AndAlso
                                  Not dr000.IsK079Null() AndAlso
                                  dr000.K079 > 0 AndAlso
                                 astrKeihiMei.Contains(
