@@ -378,10 +378,10 @@ Namespace KeihiTyosei
                         Throw New ApplicationException("経費区分が広島県低入札経費調整に対応していません。")
                     End If
 
-                    ' Only rows with a negative L010 whose L008 equals the category name can act
+                    ' Only rows with a negative L010 whose M010 (the item name) equals the category name can act
                     ' as the top of the new entries; the first such row is used.
                     Dim r = (From a In tblT163 Where CType(a, DataSet_Keihi.T163Row).L010 < 0
-                             Where CType(a, DataSet_Keihi.T163Row).L008 = KeihiKubunMei).FirstOrDefault
+                             Where CType(a, DataSet_Keihi.T163Row).M010 = KeihiKubunMei).FirstOrDefault
 
                     ' With no matching top row the sub returns without adding anything, though
                     ' qKeihi may already have been created above.
@@ -414,7 +414,7 @@ Namespace KeihiTyosei
                     End If
 
                     Dim r = (From a In tblT263 Where CType(a, DataSet_Keihi.T263Row).L010 < 0
-                             Where CType(a, DataSet_Keihi.T263Row).L008 = KeihiKubunMei).FirstOrDefault
+                             Where CType(a, DataSet_Keihi.T263Row).M010 = KeihiKubunMei).FirstOrDefault
 
                     ' As in the standard branch, a missing top row ends the sub with nothing
                     ' added.
