@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports DORVEVIA.Sentaku.DataSet_SagyoTableAdapters
 
 ''' <summary>
@@ -6,14 +5,29 @@ Imports DORVEVIA.Sentaku.DataSet_SagyoTableAdapters
 ''' </summary>
 Public Class DataSetSagyoTests
 
-    ' The adapters' Connection and Transaction are Friend, as the designer writes them: reached by reflection
-    ' and used as Object, since this project sees two sets of OleDb types.
-    Private Shared Function Member(adapter As Object, name As String) As PropertyInfo
-        Return adapter.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.NonPublic)
+    ' Each adapter reads the SQLite file that the connection string names.
+    Private Shared Function Connected(adapter As SekkeisyoTableAdapter, file As String) As SekkeisyoTableAdapter
+        adapter.Connection.ConnectionString = file
+        Return adapter
     End Function
 
-    Private Shared Function Connected(Of T)(adapter As T, connectionString As String) As T
-        Member(adapter, "Connection").GetValue(adapter).ConnectionString = connectionString
+    Private Shared Function Connected(adapter As U000TableAdapter, file As String) As U000TableAdapter
+        adapter.Connection.ConnectionString = file
+        Return adapter
+    End Function
+
+    Private Shared Function Connected(adapter As U040TableAdapter, file As String) As U040TableAdapter
+        adapter.Connection.ConnectionString = file
+        Return adapter
+    End Function
+
+    Private Shared Function Connected(adapter As U041TableAdapter, file As String) As U041TableAdapter
+        adapter.Connection.ConnectionString = file
+        Return adapter
+    End Function
+
+    Private Shared Function Connected(adapter As U043TableAdapter, file As String) As U043TableAdapter
+        adapter.Connection.ConnectionString = file
         Return adapter
     End Function
 
@@ -143,9 +157,8 @@ Public Class DataSetSagyoTests
     Public Sub RolledBackTransactionLeavesTheFileUnchanged()
         Dim file = SqliteFiles.Create(U000({1, 2, 10, 0, 1}, {1, 2, 20, 10, 1}), U040({1, 2, 10, "工事"}, {1, 2, 20, "経費"}))
         Dim ta000 = Connected(New U000TableAdapter, file)
-        Dim ta040 As New U040TableAdapter
-        Dim connection = Member(ta000, "Connection").GetValue(ta000)
-        Member(ta040, "Connection").SetValue(ta040, connection)
+        Dim connection = ta000.Connection
+        Dim ta040 As New U040TableAdapter With {.Connection = connection}
         Dim tbl000 As New DataSet_Sagyo.U000DataTable
         Dim tbl040 As New DataSet_Sagyo.U040DataTable
         ta000.FillBy_L000_L001(tbl000, 1, 2)
@@ -155,8 +168,8 @@ Public Class DataSetSagyoTests
 
         connection.Open()
         Dim transaction = connection.BeginTransaction()
-        Member(ta000, "Transaction").SetValue(ta000, transaction)
-        Member(ta040, "Transaction").SetValue(ta040, transaction)
+        ta000.Transaction = transaction
+        ta040.Transaction = transaction
         Assert.Equal(1, ta000.Update(tbl000))
         Assert.Equal(1, ta040.Update(tbl040))
         transaction.Rollback()
