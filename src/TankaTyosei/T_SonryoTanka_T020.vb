@@ -2,7 +2,7 @@ Namespace TankaTyosei
 ''' <summary>
 ''' 設計書明細送料単価
 ''' </summary>
-Public Class T_SonryoTanka_T020
+Partial Public Class T_SonryoTanka_T020
     Implements System.ComponentModel.INotifyPropertyChanged
 #Region "プロパティ"
     ''' <summary>

@@ -1,7 +1,7 @@
 Namespace TankaTyosei
 ''' <summary>
-''' Wraps one T010 row, or a U010 row from DataSet_Sagyo. Any DataRow with C010 and D010 columns
-''' works.
+''' Wraps one T010 row, a U010 row from DataSet_Sagyo, or a T110 row of the ctsys unit-price tables.
+''' Any DataRow with C010 and D010 columns works.
 ''' </summary>
 Public Class T_Tanka_T010
     Implements System.ComponentModel.INotifyPropertyChanged
@@ -42,6 +42,11 @@ Public Class T_Tanka_T010
         Me.A000 = drU010.A000
         Me.L000 = drU010.L000
         Me.T010Row = drU010
+    End Sub
+    Public Sub New(ByVal drT110 As DataSet_ctHyoujun.T110Row)
+        Me.A000 = drT110.A000
+        Me.L000 = drT110.L000
+        Me.T010Row = drT110
     End Sub
 #Region "プロパティ"
     ''' <summary>

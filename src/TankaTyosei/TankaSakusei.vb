@@ -78,7 +78,7 @@ Public Class TankaSakusei
     ''' <param name="単価コード"></param>
     ''' <returns></returns>
     ''' <remarks></remarks>
-    Public Function GetTankaT010Data(RecordSetIndex As Int16, ByVal 単価コード As String) As T_Tanka_T110
+    Public Function GetTankaT010Data(RecordSetIndex As Int16, ByVal 単価コード As String) As T_Tanka_T010
         Dim ts As T_S000
         ts = S000TableList.GetTableInfo(RecordSetIndex)
         Dim dt As DataSet_ctHyoujun.T110DataTable = New DataSet_ctHyoujun.T110DataTable
@@ -105,13 +105,13 @@ Public Class TankaSakusei
 
             Else
                 ' A missing table gives an empty object instead of an exception.
-                Return New T_Tanka_T110
+                Return New T_Tanka_T010
             End If 'ある場合　/　ない場合
         End Using
         If dt.Rows.Count > 0 Then
-            Return New T_Tanka_T110(dt(0))
+            Return New T_Tanka_T010(dt(0))
         Else
-            Return New T_Tanka_T110
+            Return New T_Tanka_T010
         End If
 
     End Function
@@ -323,13 +323,13 @@ Public Class TankaSakusei
         Return sb.ToString
     End Function
 
-    Public Function GetTankaList(ByVal 単価コード As String, ByVal lstTankaMei As List(Of YusenTankaMei)) As List(Of T_Tanka_T110)
-        Dim lst As List(Of T_Tanka_T110) = New List(Of T_Tanka_T110)
+    Public Function GetTankaList(ByVal 単価コード As String, ByVal lstTankaMei As List(Of YusenTankaMei)) As List(Of T_Tanka_T010)
+        Dim lst As List(Of T_Tanka_T010) = New List(Of T_Tanka_T010)
         Dim idx As Integer = 0
         For Each tank As YusenTankaMei In lstTankaMei
             ' TableName holds the numeric record set index here. CShort throws if it is not
             ' numeric or falls outside the Int16 range.
-            Dim t As T_Tanka_T110 = GetTankaT010Data(CShort(tank.TableName), 単価コード)
+            Dim t As T_Tanka_T010 = GetTankaT010Data(CShort(tank.TableName), 単価コード)
             ' YusenJun is the zero-based position in lstTankaMei, so list order defines priority.
             t.YusenJun = idx
             t.YusenJun = idx

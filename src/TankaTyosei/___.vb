@@ -1,6 +1,7 @@
 Imports DORVEVIA.Sentaku.TankaTyosei
 Namespace TankaTyosei
 Partial Public Class 設計書
+    Private aDataSet001 As DataSet_Sekkeisyo
 
     ''' <summary>
     ''' Keeps a reference to the passed DataSet_Sekkeisyo, not a copy, so changes made through this

@@ -1,0 +1,141 @@
+Imports System.IO
+Imports DORVEVIA.Sentaku.TankaTyosei
+
+''' <summary>
+''' Unit-price adjustment: the ctsys table list S000 leads to the unit-price tables; the estimate's
+''' designated prices (T010/T020) are kept by T_ShiteiTankas.
+''' </summary>
+Public Class TankaTyoseiTests
+    ''' <summary>Adds one row, setting the named columns (name, value, name, value, ...).</summary>
+    Private Shared Function AddRow(table As DataTable, ParamArray nameValues As Object()) As DataRow
+        Dim row = table.NewRow()
+        For i = 0 To nameValues.Length - 1 Step 2
+            row(CStr(nameValues(i))) = If(nameValues(i + 1), DBNull.Value)
+        Next
+        table.Rows.Add(row)
+        Return row
+    End Function
+
+    ''' <summary>Writes the tables into the SQLite file folder\fileName.</summary>
+    Private Shared Sub SaveAs(folder As String, fileName As String, ParamArray tables As DataTable())
+        Dim builder As New Data.Common.DbConnectionStringBuilder With {.ConnectionString = SqliteFiles.Create(tables)}
+        File.Move(CStr(builder("Data Source")), Path.Combine(folder, fileName))
+    End Sub
+
+    ''' <summary>
+    ''' A ctsys folder: S000 lists the base-price table T110_2012 (in kiso.mdb), the rental table
+    ''' T120_2012 (in sonryo.mdb) and T110_GONE, which no file holds.
+    ''' </summary>
+    Private Shared Function CtsysFolder() As String
+        Dim folder = Path.Combine(Path.GetTempPath(), "ctsys-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        Dim s000 As New DataTable("S000")
+        For Each name In {"A000", "A001", "A002"}
+            s000.Columns.Add(name, GetType(String))
+        Next
+        s000.Columns.Add("L000", GetType(Integer))
+        AddRow(s000, "L000", 2, "A000", "T120_2012", "A001", "sonryo.mdb", "A002", "pw2")
+        AddRow(s000, "L000", 1, "A000", "T110_2012", "A001", "kiso.mdb", "A002", "pw1")
+        AddRow(s000, "L000", 3, "A000", "T110_GONE", "A001", "kiso.mdb")
+        SaveAs(folder, "ctsys.mdb", s000)
+
+        Dim kiso As New DataSet_ctHyoujun.T110DataTable With {.TableName = "T110_2012"}
+        AddRow(kiso, "L000", 0, "A000", "Z001", "A010", "m3", "C010", 1200D)
+        AddRow(kiso, "L000", 1, "A000", "Z001", "C010", 999D)
+        AddRow(kiso, "L000", 0, "A000", "Z002")
+        SaveAs(folder, "kiso.mdb", kiso)
+
+        Dim sonryo As New DataSet_Sonryo.T120DataTable With {.TableName = "T120_2012"}
+        AddRow(sonryo, "L000", 0, "A000", "H001", "A010", "供用日", "C010", 6000D, "C014", 800D, "C015", 6000D)
+        SaveAs(folder, "sonryo.mdb", sonryo)
+        Return folder
+    End Function
+
+    <Fact>
+    Public Sub KisoTankaIsFoundThroughS000AndEmptyOrMissingPricesAreToldApart()
+        Dim sakusei As New TankaSakusei(CtsysFolder())
+
+        ' Only the standard rows (L000 = 0) count; the second read comes from the cached adapter.
+        For Each dummy In {1, 2}
+            Dim found = sakusei.GetKisoTankaData("T110_2012", "Z001")
+            Assert.True(found.Has単価Value)
+            Assert.Equal(1200D, found.単価)
+            Assert.Equal("T110_2012", found.TableName)
+        Next
+
+        Dim empty = sakusei.GetKisoTankaData("T110_2012", "Z002")
+        Assert.False(empty.Has単価Value)
+        Assert.NotNull(empty.OriginalDataRow)
+        Dim missing = sakusei.GetKisoTankaData("T110_2012", "Z999")
+        Assert.False(missing.Has単価Value)
+        Assert.True(missing.IsLoaded)
+        Assert.Null(missing.OriginalDataRow)
+
+        ' A table S000 does not list, or one its file does not hold, is an error.
+        Assert.ThrowsAny(Of Exception)(Function() sakusei.GetKisoTankaData("T110_NONE", "Z001"))
+        Assert.ThrowsAny(Of Exception)(Function() sakusei.GetKisoTankaData("T110_GONE", "Z001"))
+    End Sub
+
+    <Fact>
+    Public Sub SonryoTankaIsReadByTheRowsUnit()
+        Dim sakusei As New TankaSakusei(CtsysFolder())
+        Dim tanka = sakusei.GetSonryoTankaData("T120_2012", "H001")
+        Assert.Equal(6000D, tanka.単価)
+        Assert.Equal(800D, tanka.Get単価("h"))
+        Assert.Equal(6000D, tanka.Get単価("日"))
+        Assert.Equal(6000D, tanka.Get単価("供用日"))
+        Assert.Null(tanka.Get単価("m3"))
+        Assert.Null(sakusei.GetSonryoTankaData("T120_2012", "H999").Get単価("h"))
+    End Sub
+
+    <Fact>
+    Public Sub KijunTankasAsksOncePerNameCodeAndDate()
+        Dim asked As New List(Of String)
+        Dim kijun As New T_kijunTankas With {
+            .GetKisoTankaDelegate = Function(mei, id, bukakari)
+                                        asked.Add(mei & id & bukakari.Year)
+                                        Return New T_Tanka With {.採用単価名 = mei, .単価標準ID = id, .歩掛年度 = bukakari, .単価 = bukakari.Year}
+                                    End Function}
+        Assert.Equal(2012D, kijun.GetKisoTanka("A", "Z001", #4/1/2012#).単価)
+        Assert.Equal(2013D, kijun.GetKisoTanka("A", "Z001", #4/1/2013#).単価)
+        Assert.Equal(2012D, kijun.GetKisoTanka("A", "Z001", #4/1/2012#).単価)
+        kijun.GetKisoTanka("B", "Z001", #4/1/2012#)
+        Assert.Equal({"AZ0012012", "AZ0012013", "BZ0012012"}, asked)
+    End Sub
+
+    <Fact>
+    Public Sub ShiteiTankasKeepBidAndPreAdjustmentPricesPerUnit()
+        Dim t010 As New DataSet_Sekkeisyo.T010DataTable
+        AddRow(t010, "L000", 7, "A000", "K1" & vbCr & "01", "C010", 1500D)
+        AddRow(t010, "L000", 7, "A000", "K1", "C010", 1400D)
+        Dim t020 As New DataSet_Sekkeisyo.T020DataTable
+        AddRow(t020, "L000", 7, "A000", "H1" & vbCr & "01", "A010", "h", "C010", 700D, "C014", 700D, "C015", 5000D)
+        t010.AcceptChanges()
+        t020.AcceptChanges()
+        Dim tankas As New T_ShiteiTankas(7, t010, t020)
+        Dim item As New Object
+
+        Assert.Equal(1500D, tankas.GetTankaT010単価("K1"))
+        Assert.Equal(1400D, tankas.GetTankaT010専用単価("K1"))
+        Assert.Null(tankas.GetTankaT010調整前単価("K1"))
+        Assert.Equal(700D, tankas.GetSonryoTankaT020指定単価("H1", "h"))
+        Assert.Equal(5000D, tankas.GetSonryoTankaT020指定単価("H1", "日"))
+        Assert.Null(tankas.GetSonryoTankaT020指定単価("H1", "供用日"))
+
+        ' A new bid price adds the bid row and keeps the old price in the pre-adjustment row.
+        tankas.SetSonryoTankaT020指定単価("H2", 900D, 1000D, "h", item)
+        Assert.Same(item, tankas.ChangedItem)
+        Assert.Equal(900D, tankas.GetSonryoTankaT020指定単価("H2", "h"))
+        Assert.Equal(1000D, tankas.GetSonryoTankaT020調整前単価("H2", "h"))
+        Assert.Equal("h", t020.Single(Function(r) r.A000 = "H2" & vbCr & "01").A010)
+
+        ' An existing bid price changes in place; clearing it deletes bid and pre-adjustment rows.
+        tankas.SetTankaT010単価("K1", 1600D, 1450D, item)
+        Assert.Equal(1600D, tankas.GetTankaT010単価("K1"))
+        Assert.Equal(1450D, tankas.GetTankaT010調整前単価("K1"))
+        tankas.SetTankaT010単価("K1", Nothing, 1450D, item)
+        tankas.T010DataTableUpdate()
+        Assert.Equal({"K1"}, t010.Where(Function(r) r.RowState <> DataRowState.Deleted AndAlso r.RowState <> DataRowState.Detached).Select(Function(r) r.A000))
+        Assert.Equal(DataRowState.Deleted, t010.Rows(0).RowState)
+    End Sub
+End Class
