@@ -7,7 +7,7 @@ Public Class MeisaiForTankaTyouseiListSakusei
 
     Private clsTankaSakusei As TankaSakusei
     Private _KihonData_T031 As T_KihonJoho_T031
-    Private _T042DataTable
+    Private _T042DataTable As DataTable
     Sub New()
     End Sub
 
@@ -30,7 +30,7 @@ Public Class MeisaiForTankaTyouseiListSakusei
 
     Public ReadOnly Property T042DataTable As DataTable
         Get
-            Return _T042DataTable()
+            Return _T042DataTable
         End Get
     End Property
 
@@ -51,7 +51,7 @@ Public Class MeisaiForTankaTyouseiListSakusei
             ' When layered processing is off, the input list is handed back unchanged and no level
             ' rows are built.
             If KaisoSyoriMode = False Then
-                Return lstSekkeisyo
+                Return lstSekkeisyo.Cast(Of T_MeisaiForTankaTyousei)()
             End If
 
             Dim KaisoHeader As String
@@ -222,8 +222,8 @@ Public Class MeisaiForTankaTyouseiListSakusei
         Catch ex As Exception
             ' Errors are logged as warnings only; the caller gets an empty list instead of an
             ' exception.
-            myEventlog?.WriteEntry(ex.ToString, EventLogEntryType.Warning, 1, Nothing, Nothing, Nothing)
-            myFileLog?.Append(ex.ToString, EventLogEntryType.Warning, 1)
+            App_Properties.myEventlog?.WriteEntry(ex.ToString, EventLogEntryType.Warning, 1, Nothing, Nothing, Nothing)
+            App_Properties.myFileLog?.Append(ex.ToString, EventLogEntryType.Warning, 1)
 
             Return New List(Of T_MeisaiForTankaTyousei)
         End Try
@@ -263,8 +263,8 @@ Public Class MeisaiForTankaTyouseiListSakusei
             ResultData.採用単価名 = SaiyoTankaMei
             ResultData.歩掛年度 = BukakariDate
         Catch ex As Exception
-            myEventlog?.WriteEntry(ex.ToString, EventLogEntryType.Warning, 1, Nothing, Nothing, Nothing)
-            myFileLog?.Append(ex.ToString, EventLogEntryType.Warning, 1)
+            App_Properties.myEventlog?.WriteEntry(ex.ToString, EventLogEntryType.Warning, 1, Nothing, Nothing, Nothing)
+            App_Properties.myFileLog?.Append(ex.ToString, EventLogEntryType.Warning, 1)
 
             ' Any failure, including a missing T031, yields the same ID-only result, so callers
             ' always get a non-Nothing value.
@@ -306,8 +306,8 @@ Public Class MeisaiForTankaTyouseiListSakusei
             ResultData.採用単価名 = SaiyoTankaMei
             ResultData.歩掛年度 = BukakariDate
         Catch ex As Exception
-            myEventlog?.WriteEntry(ex.ToString, EventLogEntryType.Warning, 1, Nothing, Nothing, Nothing)
-            myFileLog?.Append(ex.ToString, EventLogEntryType.Warning, 1)
+            App_Properties.myEventlog?.WriteEntry(ex.ToString, EventLogEntryType.Warning, 1, Nothing, Nothing, Nothing)
+            App_Properties.myFileLog?.Append(ex.ToString, EventLogEntryType.Warning, 1)
 
             ' Any failure yields an ID-only result, as in GetKisoTanka.
             ResultData = New TankaTyosei.T_SonryoTanka With {.単価標準ID = TankaID}
@@ -634,8 +634,8 @@ Public Class MeisaiForTankaTyouseiListSakusei
             End Select
 
         Catch ex As Exception
-            myEventlog?.WriteEntry(ex.ToString, EventLogEntryType.Warning, 1, Nothing, Nothing, Nothing)
-            myFileLog?.Append(ex.ToString, EventLogEntryType.Warning, 1)
+            App_Properties.myEventlog?.WriteEntry(ex.ToString, EventLogEntryType.Warning, 1, Nothing, Nothing, Nothing)
+            App_Properties.myFileLog?.Append(ex.ToString, EventLogEntryType.Warning, 1)
             ' Unlike the lookups above, errors here are logged and then rethrown.
             Throw
         End Try

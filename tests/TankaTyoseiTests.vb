@@ -138,4 +138,157 @@ Public Class TankaTyoseiTests
         Assert.Equal({"K1"}, t010.Where(Function(r) r.RowState <> DataRowState.Deleted AndAlso r.RowState <> DataRowState.Detached).Select(Function(r) r.A000))
         Assert.Equal(DataRowState.Deleted, t010.Rows(0).RowState)
     End Sub
+
+    ' ---- Rows of the adjustment window ----
+
+    Private Shared ReadOnly EstimateRows As DataTable = MakeEstimateRows()
+
+    Private Shared Function MakeEstimateRows() As DataTable
+        Dim t As New DataTable("Sekkeisyo")
+        For Each name In {"A001", "A014", "A053"}
+            t.Columns.Add(name, GetType(String))
+        Next
+        t.Columns.Add("D000", GetType(Date))
+        t.Columns.Add("C034", GetType(Decimal))
+        t.Columns.Add("I020", GetType(Short))
+        Return t
+    End Function
+
+    ''' <summary>A row of kind kubun (D, E, H, I) for code a001 with its price, quantity, unit and category I020.</summary>
+    Private Shared Function Meisai(kubun As String, a001 As String, tanka As Decimal, suryo As Double, Optional tani As String = "m3",
+                                   Optional i020 As Short = 0, Optional saiyo As String = "2012年度",
+                                   Optional a053 As String = Nothing, Optional c034 As Object = Nothing) As T_MeisaiForTankaTyousei
+        Dim m As New T_MeisaiForTankaTyousei With {.L002 = 100, .区分 = kubun, .単価 = tanka, .数量 = suryo, .総括数量 = suryo,
+                                                    .M900 = "採用単価名=" & saiyo & ";", .Tyokukou = 0}
+        m.OriginalDataRow = AddRow(EstimateRows, "A001", a001, "A014", tani, "D000", #4/1/2012#, "I020", i020, "A053", a053, "C034", c034)
+        Return m
+    End Function
+
+    <Fact>
+    Public Sub StandardPriceComesFromTheBaseOrRentalTableForTheRowsNameCodeDateAndUnit()
+        Dim sakusei As New TankaSakusei(CtsysFolder())
+        Dim asked As New List(Of String)
+        ' As the list reader does: the row's 採用単価名 picks the table (here 2012年度), others have none.
+        Dim kijun As New T_kijunTankas With {
+            .GetKisoTankaDelegate = Function(mei, id, d)
+                                        asked.Add(mei & "/" & id & "/" & d.ToString("yyyyMMdd"))
+                                        Return If(mei = "2012年度", sakusei.GetKisoTankaData("T110_2012", id), New T_Tanka With {.単価標準ID = id})
+                                    End Function,
+            .GetSonryoTankaDelegate = Function(mei, id, d) sakusei.GetSonryoTankaData("T120_2012", id)}
+        Dim kiso = Meisai("D", "Z001", 1000D, 1)
+        Dim mitumori = Meisai("D", "Z001", 1000D, 1, saiyo:="見積単価")
+        Dim sonryoH = Meisai("H", "H001", 700D, 1, tani:="h")
+        Dim sonryoDay = Meisai("I", "H001", 700D, 1, tani:="日")
+        For Each m In {kiso, mitumori, sonryoH, sonryoDay}
+            m.KijunTankaData = kijun
+        Next
+
+        Assert.Equal(1200D, kiso.標準単価)
+        Assert.Null(mitumori.標準単価)
+        Assert.Equal(800D, sonryoH.標準単価)
+        Assert.Equal(6000D, sonryoDay.標準単価)
+        Assert.Equal({"2012年度/Z001/20120401", "見積単価/Z001/20120401"}, asked)
+    End Sub
+
+    <Fact>
+    Public Sub BidPriceOfABasePriceGoesToT010AndRowsOfTheSameCodeFollow()
+        Dim t010 As New DataSet_Sekkeisyo.T010DataTable
+        Dim t020 As New DataSet_Sekkeisyo.T020DataTable
+        Dim tankas As New T_ShiteiTankas(7, t010, t020)
+        Dim first = Meisai("D", "K1", 1200D, 2)
+        Dim second = Meisai("D", "K1", 1200D, 3)
+        Dim other = Meisai("D", "K2", 100D, 1)
+        Dim sonryo = Meisai("H", "H1", 700D, 10, tani:="h")
+        For Each m In {first, second, other, sonryo}
+            m.SenyoTanka = tankas
+        Next
+        Dim vm As New TankaTyoseiViewModel
+        vm.ViewSourceSet({first, second, other, sonryo})
+        Dim changed As New List(Of String)
+        AddHandler vm.PropertyChanged, Sub(s, e) changed.Add(e.PropertyName)
+
+        Assert.Null(second.調整単価)
+        first.調整単価 = 1500D
+        Assert.Equal(1500D, tankas.GetTankaT010単価("K1"))
+        Assert.Equal(1200D, tankas.GetTankaT010調整前単価("K1"))
+        Assert.Equal(1500D, second.調整単価)
+        Assert.True(first.TyoseiTankaChanged)
+        Assert.False(second.TyoseiTankaChanged)
+        Assert.Contains("TotalTyoseiKingaku", changed)
+        sonryo.調整単価 = 650D
+        Assert.Equal(650D, tankas.GetSonryoTankaT020指定単価("H1", "h"))
+        Assert.Equal(2 * 1500D + 3 * 1500D + 100D + 6500D, vm.TotalTyoseiKingaku)
+
+        ' With the bid price cleared the row falls back to the price before adjustment.
+        first.調整単価 = Nothing
+        Assert.Null(second.調整単価)
+        Assert.Equal(3 * 1200D, second.調整総括金額)
+    End Sub
+
+    <Fact>
+    Public Sub SpecialAndQuotedPricesStayOnTheRowAndOutOfRangeInputIsAnError()
+        Dim tankas As New T_ShiteiTankas(7, New DataSet_Sekkeisyo.T010DataTable, New DataSet_Sekkeisyo.T020DataTable)
+        Dim adjusted = Meisai("E", "S1", 850D, 2, a053:="850", c034:=900D)
+        Dim quoted = Meisai("D", "Q1", 400D, 1, saiyo:="見積単価")
+        For Each m In {adjusted, quoted}
+            m.SenyoTanka = tankas
+        Next
+        Assert.Equal(850D, adjusted.調整単価)
+        Assert.Equal(900D, adjusted.調整前単価)
+        quoted.調整単価 = 380D
+        Assert.Equal(400D, quoted.調整前単価)
+        Assert.Equal(0, tankas.T010DataTable.Rows.Count)
+
+        ' A group row hands its price to every row it stands for.
+        Dim members = {Meisai("E", "S2", 10D, 1), Meisai("E", "S2", 10D, 2)}
+        Dim group = members(0).GetLinkMeisaiClone(members(0).L002, members)
+        group.調整単価 = 12D
+        Assert.Equal({12D, 12D}, members.Select(Function(m) m.調整単価.Value))
+        Assert.True(members(1).TyoseiTankaChanged)
+
+        Dim vm As New TankaTyoseiViewModel
+        vm.ViewSourceSet({adjusted})
+        Dim errorRows As New List(Of Object)
+        AddHandler vm.MeisaiTankaErrorOccurred, Sub(s, e) errorRows.Add(e.Item)
+        adjusted.調整単価 = 100000000000D
+        Assert.True(adjusted.HasError)
+        Assert.Contains("最大値", adjusted.Error)
+        Assert.Equal({adjusted}, errorRows)
+        adjusted.調整単価 = 1D
+        Assert.False(adjusted.HasError)
+    End Sub
+
+    <Fact>
+    Public Sub ViewModelFiltersByCategoryAndSumsTheTotals()
+        Dim zairyo = Meisai("D", "Z1", 100D, 1, i020:=0S)
+        Dim roumu = Meisai("D", "R1", 200D, 1, i020:=1S)
+        Dim syozappi = Meisai("D", "Z9", 300D, 1, i020:=0S)
+        syozappi.名称 = "諸雑費"
+        Dim kyoutuu = Meisai("D", "Z2", 1000D, 1, i020:=0S)
+        kyoutuu.L002 = 1000
+        kyoutuu.Tyokukou = 1
+        Dim tankas As New T_ShiteiTankas(7, New DataSet_Sekkeisyo.T010DataTable, New DataSet_Sekkeisyo.T020DataTable)
+        For Each m In {zairyo, roumu, syozappi, kyoutuu}
+            m.SenyoTanka = tankas
+        Next
+        Dim vm As New TankaTyoseiViewModel
+        vm.ViewSourceSet({zairyo, roumu, syozappi, kyoutuu})
+
+        vm.RoumuhiChecked = False
+        Dim shown = vm.DataGridViewSource.ToArray
+        Assert.Equal({zairyo, kyoutuu}, shown.Take(2))
+        Assert.Equal(-1, shown.Last.L000)
+        vm.SyozappiVisible = True
+        Assert.Contains(syozappi, vm.DataGridViewSource)
+
+        Dim jougen As New KeihiTyosei.KeihiSyukeiData(KeihiTyosei.KingakuDataType.上限金額) With {.工事費ID = 0, .直接工事費 = 2000D}
+        Dim tyousei As New KeihiTyosei.KeihiSyukeiData(KeihiTyosei.KingakuDataType.調整金額) With {.工事費ID = 0}
+        vm.SekkeisyoSyukeiDataList = New List(Of KeihiTyosei.KeihiSyukeiData) From {jougen, tyousei}
+        vm.SekkeisyoKakakuUpdate()
+        Assert.Equal(2000D, vm.TotalKingaku)
+        Assert.Equal(2000D - 1600D, vm.Sagaku)
+        zairyo.調整単価 = 50D
+        Assert.Equal(550D, tyousei.直接工事費)
+        Assert.Equal(1000D, tyousei.共通仮設費積上合計)
+    End Sub
 End Class
