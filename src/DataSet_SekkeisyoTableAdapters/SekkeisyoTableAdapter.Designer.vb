@@ -172,16 +172,16 @@ Namespace DataSet_SekkeisyoTableAdapters
             Me._commandCollection(0) = New Global.System.Data.OleDb.OleDbCommand()
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT            T040.B000, T040.L000, T040.L001, T040.L002, T000.L004, T040.A000"& _ 
-                ", T040.A001, T040.A004, T040.A006, T040.A011, T040.A012, T040.A013, T040.A014, U0"& _ 
+                ", T040.A001, T040.A004, T040.A006, T040.A011, T040.A012, T040.A013, T040.A014, T0"& _ 
                 "40.A016, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                        T040.C010, T040.C011, T040."& _ 
                 "C012, T040.C013, T040.M900, T000.L005, T040.M032, T040.A003, T040.A052, T040.D000"& _ 
                 ", T040.I020, T040.I024, T040.I025, T040.I026, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                  "& _ 
-                "      T040.M033, T040.I033, T040.I034, T040.I035, T040.I045, T040.A051, T040.I053, U"& _ 
+                "      T040.M033, T040.I033, T040.I034, T040.I035, T040.I045, T040.A051, T040.I053, T"& _ 
                 "040.I054, T040.A010, T040.A015, T040.C014, T040.M010, T040.M011, T040.M013, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                  "& _ 
                 "      T040.M014, T040.A040, T040.C015, T040.I011, T040.A053, T040.C033, T040.C034,"& _ 
                 " T040.I048, T040.S038, T000.L003, T040.I000, T040.I001, T040.I015"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM              (T000 INNER "& _ 
-                "JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                        T040 ON T000.L000 = T040.L000 AND U0"& _ 
-                "00.L001 = T040.L001 AND T000.L002 = T040.L002)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE             (U"& _ 
+                "JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                        T040 ON T000.L000 = T040.L000 AND T0"& _ 
+                "00.L001 = T040.L001 AND T000.L002 = T040.L002)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE             (T"& _ 
                 "040.L000 = ?) AND (T040.L001 = ?) AND (T040.L002 <> 30)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("L000", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "L000", Global.System.Data.DataRowVersion.Current, false, Nothing))

@@ -128,7 +128,7 @@ Namespace DataSet_SekkeisyoTableAdapters
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT `B000`, `L000`, `L001`, `L002`, `I000`, `L010`, `L003`, `L011`, `M010`, `"& _ 
                 "M900` FROM `T043` WHERE (`L000` = ?) AND (`L001` = ?) AND (`L010` >= ?) AND (`L0"& _ 
-                "10` <= ?) AND (`I000` >= ?) AND (`I000` <= ?)"
+                "10` < ?) AND (`I000` >= ?) AND (`I000` <= ?)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("L000", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "L000", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("L001", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "L001", Global.System.Data.DataRowVersion.Current, false, Nothing))
