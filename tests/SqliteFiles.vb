@@ -48,6 +48,7 @@ Friend Module SqliteFiles
 
     ''' <summary>The declared type that makes Mono.Data.Sqlite read a value back as the column's type.</summary>
     Private Function SqlType(type As Type) As String
+        If type Is GetType(Byte()) Then Return "BLOB"
         Select Case Type.GetTypeCode(type)
             Case TypeCode.Byte : Return "TINYINT"
             Case TypeCode.Int16 : Return "SMALLINT"
