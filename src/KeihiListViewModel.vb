@@ -279,6 +279,7 @@ Public Class KeihiListViewModel
                     MaxID += 1
                     With newitem
                         .ID = MaxID
+                        .ChangeKojihiID(selectedItem.工事費ID, selectedItem.工事費名)
                         .親ID = selectedItem.親ID
                         .L003 = selectedItem.L003
                         .Level = selectedItem.Level
@@ -301,6 +302,7 @@ Public Class KeihiListViewModel
                     End If
                     With newitem
                         .ID = MaxID
+                        .ChangeKojihiID(selectedItem.工事費ID, selectedItem.工事費名)
                         .親ID = selectedItem.ID
                         If selectedItem.HasChildMeisai Then
                             ' Example: children with L003 values 1, 2 and 5 give 6. A row with no

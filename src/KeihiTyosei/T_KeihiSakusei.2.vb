@@ -27,8 +27,8 @@ Partial Public Class T_KeihiSakusei
         Dim drResults = (From dr000 As T000Row In tblT000.AsEnumerable
                          Join dr040 As T040Row In tblT040.AsEnumerable
                          On dr000.L002 Equals dr040.L002
-                         Where dr000.L001 = SekkeisyoID AndAlso dr000.L002 = StartID AndAlso
-                         dr040.L001 = SekkeisyoID AndAlso dr040.L002 = StartID AndAlso
+                         Where dr000.L000 = SekkeisyoID AndAlso dr000.L002 = StartID AndAlso
+                         dr040.L000 = SekkeisyoID AndAlso dr040.L002 = StartID AndAlso
                          dr000.Is有効行Null AndAlso
                          dr040.Is有効行Null).FirstOrDefault
         ' When no valid row matches StartID in both tables, nothing is added and intGyo is left
@@ -94,8 +94,8 @@ Partial Public Class T_KeihiSakusei
         Dim drResults = (From dr000 As U000Row In tblU000.AsEnumerable
                          Join dr040 As U040Row In tblU040.AsEnumerable
                          On dr000.L002 Equals dr040.L002
-                         Where dr000.L001 = SekkeisyoID AndAlso dr000.L002 = StartID AndAlso
-                         dr040.L001 = SekkeisyoID AndAlso dr040.L002 = StartID AndAlso
+                         Where dr000.L000 = SekkeisyoID AndAlso dr000.L002 = StartID AndAlso
+                         dr040.L000 = SekkeisyoID AndAlso dr040.L002 = StartID AndAlso
                          dr000.Is有効行Null AndAlso
                          dr040.Is有効行Null).FirstOrDefault
         If drResults IsNot Nothing Then
@@ -212,8 +212,8 @@ Partial Public Class T_KeihiSakusei
         Dim query = From dr000 As T000Row In tblT000.AsEnumerable
                           Join dr040 As T040Row In tblT040.AsEnumerable
                           On dr000.L002 Equals dr040.L002
-                          Where dr000.L001 = SekkeisyoID AndAlso dr000.L002 > StartID AndAlso
-                          dr040.L001 = SekkeisyoID AndAlso dr000.L002 > StartID AndAlso
+                          Where dr000.L000 = SekkeisyoID AndAlso dr000.L002 > StartID AndAlso
+                          dr040.L000 = SekkeisyoID AndAlso dr000.L002 > StartID AndAlso
                           dr000.L004 = StartID AndAlso
                                 dr000.Is有効行Null AndAlso
                            dr040.Is有効行Null
@@ -247,8 +247,8 @@ Partial Public Class T_KeihiSakusei
         Dim query = From dr000 As U000Row In tblU000.AsEnumerable
                          Join dr040 As U040Row In tblU040.AsEnumerable
                          On dr000.L002 Equals dr040.L002
-                         Where dr000.L001 = SekkeisyoID AndAlso dr000.L002 > StartID AndAlso
-                         dr040.L001 = SekkeisyoID AndAlso dr000.L002 > StartID AndAlso
+                         Where dr000.L000 = SekkeisyoID AndAlso dr000.L002 > StartID AndAlso
+                         dr040.L000 = SekkeisyoID AndAlso dr000.L002 > StartID AndAlso
                          dr000.L004 = StartID AndAlso
                                dr000.Is有効行Null AndAlso
                           dr040.Is有効行Null

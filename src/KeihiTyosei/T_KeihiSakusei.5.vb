@@ -226,7 +226,7 @@ Partial Public Class T_KeihiSakusei
 
     Private Sub NewKeihiDataTableSakusei(ByVal KeihiTyoseiData As KeihiTyoseiData, ByVal KeihiKubunTopID As Integer, ByRef tblT163 As System.Data.DataTable)
         Dim TopitemKeihiMeisai = (From itemKeihiMeisai In KeihiTyoseiData.T_KeihiList
-                                  Where itemKeihiMeisai.ID = KeihiKubunTopID).FirstOrDefault
+                                  Where itemKeihiMeisai.親ID = KeihiKubunTopID).FirstOrDefault
 
         Dim R = tblT163.NewRow()
         R.Item("L000") = KeihiTyoseiData.WorkSekkeisyoNo
@@ -236,8 +236,8 @@ Partial Public Class T_KeihiSakusei
         ' count 1, 2, 3 under each parent.
         R.Item("L003") = -KeihiKubunTopID
         R.Item("L010") = KeihiKubunTopID
-        ' TopitemKeihiMeisai comes from FirstOrDefault, so T_KeihiList must hold an item whose ID
-        ' equals KeihiKubunTopID, or this throws a NullReferenceException.
+        ' The top item is the one whose parent is KeihiKubunTopID, as the load gives it (親ID from
+        ' L010), so the top row keeps L010 = top ID and L011 = the item's own ID.
         R.Item("L011") = TopitemKeihiMeisai.ID
         R.Item("M010") = TopitemKeihiMeisai.調整項目名
         R.Item("M900") = TopitemKeihiMeisai.M900

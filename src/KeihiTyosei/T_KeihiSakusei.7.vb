@@ -22,10 +22,10 @@ Partial Public Class T_KeihiSakusei
                         Dim NewJoinKeihiList = From JoinData In KeihiTyoseiData.T_KeihiList
                                                Where JoinData.親ID < 0
 
-                        Dim JoinKeihiList As New List(Of KeihiTyoseiWindow.T_Keihi)
+                        Dim JoinKeihiList As New List(Of T_Keihi)
 
 
-                        For Each JoinData As KeihiTyoseiWindow.T_Keihi In NewJoinKeihiList
+                        For Each JoinData As T_Keihi In NewJoinKeihiList
                             Dim NewT040JoinRowData = From dr000 In SekkeisyoDataTable_T000
                                                      Join dr040 In SekkeisyoDataTable_T040
                                                      On dr000.L002 Equals dr040.L002
@@ -60,7 +60,7 @@ Partial Public Class T_KeihiSakusei
                             ta_U040.FillBy_L000_MoreThanL001_LessThanL001(KoujihiData_T040, SekkeisyoNo, 210000 + SekisanNo, 210300 + SekisanNo)
                         End If
 
-                        For Each Data In JoinKeihiList
+                        For Each Data As T_Keihi In JoinKeihiList
                             If Data.工事費ID = 0 Then KeihiRenkei(Data.ID, Data.工事費ID, Data.調整項目名, Zendata_T000, Zendata_T040)
                             If KeihiTyoseiData.KojihiCount > 1 Then
                                 KeihiRenkei_HukusuKojihi(Data.ID, SekisanNo, Data.工事費ID, Data.調整項目名, KoujihiData_T000, KoujihiData_T040)
@@ -108,7 +108,7 @@ Partial Public Class T_KeihiSakusei
 
                             Dim Level0DataYusenHyoujiJyunIx As Integer = 0
                             Dim h As Integer
-                            For Each R As KeihiTyoseiWindow.T_Keihi In Level0querysource.ToArray
+                            For Each R As T_Keihi In Level0querysource.ToArray
                                 If R.OriginalSekkeisyoKaisoDataRow Is Nothing Then
                                     If R.DeleteState = False Then
                                         KeihiIndex = R.ID
@@ -154,7 +154,7 @@ Partial Public Class T_KeihiSakusei
                             ta_U040.FillBy_L000_MoreThanL001_LessThanL001(KoujihiData_T040, SekkeisyoNo, 210000 + SekisanNo, 210300 + SekisanNo)
                         End If
 
-                        For Each Data In KeihiList
+                        For Each Data As T_Keihi In KeihiList
                             If Data.工事費ID = 0 Then KeihiRenkei(Data.ID, Data.工事費ID, Data.調整項目名, Zendata_T000, Zendata_T040)
                             If KeihiTyoseiData.KojihiCount > 1 Then
                                 KeihiRenkei_HukusuKojihi(Data.ID, SekisanNo, Data.工事費ID, Data.調整項目名, KoujihiData_T000, KoujihiData_T040)
@@ -230,10 +230,10 @@ Partial Public Class T_KeihiSakusei
                         Dim NewJoinKeihiList = From JoinData In KeihiTyoseiData.T_KeihiList
                                                Where JoinData.親ID < 0
 
-                        Dim JoinKeihiList As New List(Of KeihiTyoseiWindow.T_Keihi)
+                        Dim JoinKeihiList As New List(Of T_Keihi)
 
 
-                        For Each JoinData As KeihiTyoseiWindow.T_Keihi In NewJoinKeihiList
+                        For Each JoinData As T_Keihi In NewJoinKeihiList
                             Dim NewT040JoinRowData = From dr000 In SekkeisyoDataTable_T000
                                                      Join dr040 In SekkeisyoDataTable_T040
                                                      On dr000.L002 Equals dr040.L002
@@ -268,7 +268,7 @@ Partial Public Class T_KeihiSakusei
                             ta_T040.FillBy_L000_MoreThanL001_LessThanL001(KoujihiData_T040, SekkeisyoNo, 210000 + SekisanNo, 210300 + SekisanNo)
                         End If
 
-                        For Each Data In JoinKeihiList
+                        For Each Data As T_Keihi In JoinKeihiList
                             If Data.工事費ID = 0 Then KeihiRenkei(Data.ID, Data.工事費ID, Data.調整項目名, Zendata_T000, Zendata_T040)
                             If KeihiTyoseiData.KojihiCount > 1 Then
                                 KeihiRenkei_HukusuKojihi(Data.ID, SekisanNo, Data.工事費ID, Data.調整項目名, KoujihiData_T000, KoujihiData_T040)
@@ -316,7 +316,7 @@ Partial Public Class T_KeihiSakusei
 
                             Dim Level0DataYusenHyoujiJyunIx As Integer = 0
                             Dim h As Integer
-                            For Each R As KeihiTyoseiWindow.T_Keihi In Level0querysource.ToArray
+                            For Each R As T_Keihi In Level0querysource.ToArray
                                 If R.OriginalSekkeisyoKaisoDataRow Is Nothing Then
                                     If R.DeleteState = False Then
                                         KeihiIndex = R.ID
@@ -362,7 +362,7 @@ Partial Public Class T_KeihiSakusei
                             ta_T040.FillBy_L000_MoreThanL001_LessThanL001(KoujihiData_T040, SekkeisyoNo, 210000 + SekisanNo, 210300 + SekisanNo)
                         End If
 
-                        For Each Data In KeihiList
+                        For Each Data As T_Keihi In KeihiList
                             If Data.工事費ID = 0 Then KeihiRenkei(Data.ID, Data.工事費ID, Data.調整項目名, Zendata_T000, Zendata_T040)
                             If KeihiTyoseiData.KojihiCount > 1 Then
                                 KeihiRenkei_HukusuKojihi(Data.ID, SekisanNo, Data.工事費ID, Data.調整項目名, KoujihiData_T000, KoujihiData_T040)
