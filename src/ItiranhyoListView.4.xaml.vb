@@ -322,8 +322,8 @@ Partial Public Class ItiranhyoListView
             End If
         Catch ex As Exception
             ' Layout errors are only logged as warnings, so the panel may be left partly updated.
-            If Not myFileLog Is Nothing Then
-                myFileLog.Append(ex.ToString, EventLogEntryType.Warning, 1)
+            If Not App_Properties.myFileLog Is Nothing Then
+                App_Properties.myFileLog.Append(ex.ToString, EventLogEntryType.Warning, 1)
             End If
         End Try
         'big.61End Sub
@@ -424,11 +424,11 @@ Partial Public Class ItiranhyoListView
 
 
         Catch ex As Exception
-            If Not myEventlog Is Nothing Then
-                myEventlog.WriteEntry(ex.ToString, EventLogEntryType.Warning, 1, Nothing, Nothing, Nothing)
+            If Not App_Properties.myEventlog Is Nothing Then
+                App_Properties.myEventlog.WriteEntry(ex.ToString, EventLogEntryType.Warning, 1, Nothing, Nothing, Nothing)
             End If
-            If Not myFileLog Is Nothing Then
-                myFileLog.Append(ex.ToString, EventLogEntryType.Warning, 1)
+            If Not App_Properties.myFileLog Is Nothing Then
+                App_Properties.myFileLog.Append(ex.ToString, EventLogEntryType.Warning, 1)
             End If
             ' On an error the window gets no icon instead of failing.
             Return Nothing
@@ -448,8 +448,8 @@ Partial Public Class ItiranhyoListView
             Return vm.CreatTreeViewModel(viewsource)
 
         Catch ex As Exception
-            If Not myFileLog Is Nothing Then
-                myFileLog.Append(ex.ToString, EventLogEntryType.Warning, 1)
+            If Not App_Properties.myFileLog Is Nothing Then
+                App_Properties.myFileLog.Append(ex.ToString, EventLogEntryType.Warning, 1)
             End If
             Return False
         End Try

@@ -121,102 +121,23 @@ Partial Public Class ItiranhyoListView
 
     Private disposedValue As Boolean
 
-    Friend WithEvents LayoutRoot As Grid
-    Friend WithEvents Grid_Header As Grid
     Friend WithEvents Border7 As Border
-    Friend WithEvents TextBlock_Setumei00 As TextBlock
-    Friend WithEvents TextBlock_Setumei01 As TextBlock
-    Friend WithEvents imgLink As Image
-    Friend WithEvents btnLink_ToolTip As TextBlock
-    Friend WithEvents imgCopy As Image
-    Friend WithEvents btnCopy_ToolTip As TextBlock
-    Friend WithEvents imgJump As Image
     Friend WithEvents EllipseOK As Ellipse
-    Friend WithEvents btnOK_Text As System.Windows.Documents.Run
-    Friend WithEvents btnSaiKeisan As Button
-    Friend WithEvents btnSaiKeisan_Text As System.Windows.Documents.Run
     Friend WithEvents [stop] As Grid
     Friend WithEvents txbStop As TextBlock
-    Friend WithEvents btnStop_Text As System.Windows.Documents.Run
     Friend WithEvents imgPrint As Image
     Friend WithEvents btnPrint_ToolTip As TextBlock
     Friend WithEvents help As Grid
-    Friend WithEvents Grid_詳細設定 As Grid
-    Friend WithEvents chksyosai As CheckBox
-    Friend WithEvents grdSyosaiMain As Grid
     Friend WithEvents Border9 As Border
     Friend WithEvents Border4 As Border
     Friend WithEvents Border5 As Border
     Friend WithEvents Border6 As Border
     Friend WithEvents Border8 As Border
-    Friend WithEvents No0 As Grid
-    Friend WithEvents cmbKouji As ComboBox
-    Friend WithEvents btnKouji As Button
-    Friend WithEvents TextBlock_Setumei0 As TextBlock
-    Friend WithEvents No1 As Grid
-    Friend WithEvents imgNumber1 As Grid
-    Friend WithEvents TextBlock_Setumei1 As TextBlock
-    Friend WithEvents imgHelp1 As Grid
-    Friend WithEvents imgHelp1_ToolTip As TextBlock
-    Friend WithEvents cmbKojihimei As ComboBox
-    Friend WithEvents imgNumber2 As Grid
-    Friend WithEvents imgNumber4 As Grid
-    Friend WithEvents TextBlock_Setumei2 As TextBlock
-    Friend WithEvents imgHelp2 As Grid
-    Friend WithEvents imgHelp2_ToolTip As TextBlock
-    Friend WithEvents lblUtiwake As Label
-    Friend WithEvents cmbLevel As ComboBox
-    Friend WithEvents chkSekoP As CheckBox
-    Friend WithEvents TextBlock1 As TextBlock
-    Friend WithEvents No3 As Grid
-    Friend WithEvents imgNumber3 As Grid
-    Friend WithEvents txtNum3 As System.Windows.Documents.Run
-    Friend WithEvents imgNumber3_2 As Grid
-    Friend WithEvents Run_全リンクCheckラベル As System.Windows.Documents.Run
-    Friend WithEvents TextBlock_Setumei3 As TextBlock
-    Friend WithEvents imgHelp3 As Grid
-    Friend WithEvents imgHelp3_ToolTip As TextBlock
     Friend WithEvents stpCopyLink As StackPanel
-    Friend WithEvents Grid_GroupAndKensaku As Grid
-    Friend WithEvents RowDefinition_Group As RowDefinition
-    Friend WithEvents chkLinkGroup As CheckBox
-    Friend WithEvents btnSearch As Button
-    Friend WithEvents SearchUserControl1 As SkClasses.WPF.Search.Views.SearchUserControl
     Friend WithEvents Border1 As Border
     Friend WithEvents Border2 As Border
     Friend WithEvents TextBlock2 As TextBlock
-    Friend WithEvents grdMeisai As Grid
-    Friend WithEvents ColumnDefinition_MeisaiKaiso As ColumnDefinition
-    Friend WithEvents txbRetusetumei As TextBlock
-    Friend WithEvents lbl_Count As Label
-    Friend WithEvents chkIsFilterVisible As CheckBox
-    Friend WithEvents lblKen As Label
-    Friend WithEvents ExTreeViewKaiso As SkClasses.WPF.Windows.Controls.ExTreeView
-    Friend WithEvents GridSplitter_MeisaiKaiso As GridSplitter
-    Friend WithEvents 選択2 As DataGridCheckBoxColumn
-    Friend WithEvents 選択1 As DataGridCheckBoxColumn
-    Friend WithEvents L002Column As DataGridTextColumn
-    Friend WithEvents 区分文字Column As DataGridTextColumn
-    Friend WithEvents 明細種類Column As DataGridTextColumn
-    Friend WithEvents A000Column As DataGridTextColumn
-    Friend WithEvents 付替コードColumn As DataGridTextColumn
-    Friend WithEvents C012Column As DataGridTextColumn
-    Friend WithEvents 総括数量Column As DataGridTextColumn
-    Friend WithEvents 数量率Column As DataGridTextColumn
-    Friend WithEvents I010Column As DataGridTextColumn
-    Friend WithEvents L010Column As DataGridTextColumn
-    Friend WithEvents 単価率Column As DataGridTextColumn
-    Friend WithEvents 単価率後Column As DataGridTextColumn
-    Friend WithEvents L011Column As DataGridTextColumn
-    Friend WithEvents 階層文字列Column As DataGridTemplateColumn
-    Friend WithEvents リンクグループ As DataGridTextColumn
-    Friend WithEvents リンクIDComboBoxColumn As DataGridComboBoxColumn
-    Friend WithEvents 条件DataGridColumn As DataGridTextColumn
-    Friend WithEvents 親コードDataGridColumn As DataGridTextColumn
-    Friend WithEvents No4 As Grid
     Friend WithEvents TextBlock_Setumei4 As TextBlock
-    Friend WithEvents stpCopyLink2 As StackPanel
-    Friend WithEvents chkLinkALL2 As CheckBox
     Friend WithEvents chkCopyALL2 As CheckBox
 
 End Class

@@ -47,38 +47,7 @@ Partial Public Class ItiranhyoListView
     Private _blnPropertychangedhandle As Boolean
     Private rowContainer As New Dictionary(Of Integer, System.Windows.Controls.DataGridRow)
 
-    Friend WithEvents chkSetumei As System.Windows.Controls.CheckBox
-    Friend WithEvents btnLink As System.Windows.Controls.Button
-    Friend WithEvents btnCopy As System.Windows.Controls.Button
-    Friend WithEvents btnJump As System.Windows.Controls.Button
     Friend WithEvents jump As System.Windows.Controls.Grid
-    Friend WithEvents btnOK As System.Windows.Controls.Button
-    Friend WithEvents btnStop As System.Windows.Controls.Button
-    Friend WithEvents btnOutPut As System.Windows.Controls.Button
-    Friend WithEvents btnHelp As System.Windows.Controls.Button
-    Friend WithEvents grdSyosai As System.Windows.Controls.Grid
-    Friend WithEvents chkChokkou As System.Windows.Controls.CheckBox
-    Friend WithEvents chkKyoutuukasetuhi As System.Windows.Controls.CheckBox
-    Friend WithEvents CheckBoxMeisaiSyuriEnable As System.Windows.Controls.CheckBox
-    Friend WithEvents No2 As System.Windows.Controls.Grid
-    Friend WithEvents chkUtiwake As System.Windows.Controls.CheckBox
-    Friend WithEvents chkTankahyou As System.Windows.Controls.CheckBox
-    Friend WithEvents chkTokutan As System.Windows.Controls.CheckBox
-    Friend WithEvents chkKikaiUnten As System.Windows.Controls.CheckBox
-    Friend WithEvents chkKiso As System.Windows.Controls.CheckBox
-    Friend WithEvents chkSonryou As System.Windows.Controls.CheckBox
-    Friend WithEvents CheckBox_明細種類_工事 As System.Windows.Controls.CheckBox
-    Friend WithEvents CheckBox_明細種類_種目 As System.Windows.Controls.CheckBox
-    Friend WithEvents CheckBox_明細種類_科目 As System.Windows.Controls.CheckBox
-    Friend WithEvents CheckBox_明細種類_中科目 As System.Windows.Controls.CheckBox
-    Friend WithEvents CheckBox_明細種類_細目 As System.Windows.Controls.CheckBox
-    Friend WithEvents CheckBox_明細種類_別紙明細 As System.Windows.Controls.CheckBox
-    Friend WithEvents CheckBox_明細種類_代価表 As System.Windows.Controls.CheckBox
-    Friend WithEvents chkLinkALL As System.Windows.Controls.CheckBox
-    Friend WithEvents chkCopyALL As System.Windows.Controls.CheckBox
-    Friend WithEvents chkGroupTukekaeCode As System.Windows.Controls.CheckBox
-    Friend WithEvents ItiranDataGrid As System.Windows.Controls.DataGrid
-    Friend WithEvents 区分ImageColumn As System.Windows.Controls.DataGridTemplateColumn
 
     'パラメータセンター設定
     Public Property パラメータセンター設定 As String
@@ -314,8 +283,8 @@ Partial Public Class ItiranhyoListView
         Me.区分ImageColumn.SortMemberPath = "区分アイコン記号"
 
         No2.Height = 30.0
-        ' Collapsing row 1 of No2 hides chkLinkALL, chkCopyALL and chkGroupTukekaeCode, which all
-        ' sit in that row. No2's height of 30 then matches row 0 alone.
+        ' Collapsing row 1 of No2 hides the 明細種類 check boxes, which sit in that row. No2's height of
+        ' 30 then matches row 0 alone.
         No2.RowDefinitions(1).Height = New GridLength(0)
         grdSyosai.Height = 100.0
 
@@ -364,12 +333,12 @@ Partial Public Class ItiranhyoListView
 
     ''' <summary>
     ''' This is raised from inside InitializeComponent, after the field initializers but before the
-    ''' rest of the constructor body. It requires Application.Current.Properties("protect") to hold
-    ''' an SkProtection_GI; otherwise Global_Protect is Nothing and reading ProKihon throws.
+    ''' rest of the constructor body. Without an SkProtection_GI in Application.Current.Properties("protect")
+    ''' (the program started on its own) the buttons are greyed as for ProKihon other than 1.
     ''' </summary>
     Private Sub Window_Initialized(sender As Object, e As EventArgs)
      
-        If Global_Protect.ProKihon <> 1 Then
+        If Global_Protect Is Nothing OrElse Global_Protect.ProKihon <> 1 Then
 
             ' When ProKihon is not 1, all seven buttons get the same flat grey, #FFDDDDDD.
             Me.btnLink.Background = DirectCast((New BrushConverter().ConvertFromString("#FFDDDDDD")), Brush)
