@@ -153,12 +153,14 @@ Public Class KeihiListViewModel
     Public Sub New(newViewSource As IEnumerable(Of KeihiTyosei.T_Keihi))
         '新しいビューソースをプロパティに設定します。
         _viewSource = newViewSource
+        _nocViewSource = New NotifiableObservableCollection(Of T_Keihi)(newViewSource)
         '新しいコレクションビューをビューソースに基づいて作成します。
-        _collectionView = CollectionViewSource.GetDefaultView(newViewSource.ToList)
+        ' It is the default view of the collection the grid shows (OvservalCollectionViewSource), so
+        ' the search filters the grid's rows.
+        _collectionView = CollectionViewSource.GetDefaultView(_nocViewSource)
 
         '検索機能ビューモデルを作成します。
         _search = New SearchViewModel(Of KeihiTyosei.T_Keihi)(_collectionView, AddressOf ItemMatch)
-        _nocViewSource = New NotifiableObservableCollection(Of T_Keihi)(newViewSource)
         ' The handler is attached only here, so New() leaves the totals without change
         ' notification.
         AddHandler _nocViewSource.ItemPropertyChanged, AddressOf _view_ItemPropertyChanged
