@@ -1515,6 +1515,12 @@ Public Class T_ItiranhyoList
         End Get
     End Property
 
+    Public ReadOnly Property A000 As String
+        Get
+            Return Me.GetValue(Of String)(Me.OriginalDataRow, "A000", "")
+        End Get
+    End Property
+
     Public ReadOnly Property A001 As String
         Get
             Return Me.GetValue(Of String)(Me.OriginalDataRow, "A001", "")

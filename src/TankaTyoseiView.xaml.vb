@@ -73,6 +73,7 @@ Partial Public Class TankaTyoseiView
         Dim ViewModel As TankaTyoseiViewModel = CType(Me.Resources("TankaTyoseiViewModel1"), TankaTyoseiViewModel)
         ViewModel.ViewSourceSet(ViewSource)
         _DataViewSourceALL = ViewSource
+        _KihonT031 = T031Kihon
 
         Dim tmpItiranShow As New ItiranhyoListViewModel(ViewModel.DataGridViewSource)
         Me.DataContext = tmpItiranShow
@@ -91,9 +92,10 @@ Partial Public Class TankaTyoseiView
             Dim tmpItiran As New ItiranhyoListViewModel(ViewModel.DataGridViewSource)
             Me.DataContext = tmpItiran
 
-            ' ToArray gives the grid a snapshot of the view source at this moment. It shows later
-            ' changes only when this method or Loaded runs again.
-            ItiranDataGrid.ItemsSource = tmpItiran._viewSource.ToArray
+            ' The grid shows the view model's search view: a snapshot of the view source at this
+            ' moment, filtered by the search box. It shows later changes only when this method or
+            ' Loaded runs again.
+            ItiranDataGrid.ItemsSource = tmpItiran._collectionView
         Catch ex As Exception
             If Me.App_Properties.myEventlog IsNot Nothing Then Me.App_Properties.myEventlog.WriteEntry(ex.ToString, EventLogEntryType.Warning, 1)
             If Me.App_Properties.myFileLog IsNot Nothing Then Me.App_Properties.myFileLog.Append(ex.ToString, EventLogEntryType.Warning, 1)
@@ -288,7 +290,7 @@ Partial Public Class TankaTyoseiView
     Private Sub TankaTyoseiView_Loaded(sender As Object, e As RoutedEventArgs) Handles Me.Loaded
 
         Dim nItiranhyoListViewModel As ItiranhyoListViewModel = CType(Me.DataContext, ItiranhyoListViewModel)
-        Me.ItiranDataGrid.ItemsSource = CType(nItiranhyoListViewModel._viewSource, IEnumerable(Of T_ItiranhyoList)).ToArray
+        Me.ItiranDataGrid.ItemsSource = nItiranhyoListViewModel._collectionView
         Dim ViewModel As TankaTyoseiViewModel = CType(Me.Resources("TankaTyoseiViewModel1"), TankaTyoseiViewModel)
 
 
