@@ -138,7 +138,7 @@ Partial Public Class ItiranhyoListView
                     viewModel.明細一覧階層ツリー連動 = True
                 End If
 
-            Case "リンク先設定"
+            Case "リンク先設定", "PDF読込後リンク設定", "リンク設定一覧表"
                 btnSaiKeisan.Visibility = Visibility.Collapsed
 
 
@@ -384,7 +384,7 @@ Partial Public Class ItiranhyoListView
                     ' These run after ModeChange_Cbx, so in this mode the boxes for kinds that
                     ' exist end up checked whatever the parameters said. This happens only when a
                     ' design section is present.
-                    If _Mode = "リンク先設定" Then
+                    If _Mode = "リンク先設定" OrElse _Mode = "PDF読込後リンク設定" OrElse _Mode = "リンク設定一覧表" Then
                         '機械運転のタイプ有り
                         If blnKikaiUnten = True Then
                             ' IsChecked is a nullable Boolean. The box is switched on only when it

@@ -17,19 +17,21 @@ Partial Public Class ItiranhyoListView
         'big.74 Sub btnOK_Click(単価契約一覧表から数量書データをコピー) 2012/07/10()
         _dtStart = Now
 
-        ' 歩掛調整 and the contract link list mode hand off to the copy handler. Link list display and
-        ' selection fall through to the view model path below. Every other mode returns the rows
-        ' ticked for copy or link.
+        ' 歩掛調整, 一覧表表示 and the contract link list mode (no tick columns) hand off to the copy
+        ' handler. Link list display, selection and setting fall through to the view model path below.
+        ' Every other mode returns the rows ticked for copy or link, with the button's Tag as CopyMode.
         Select Case _Mode
-            Case "歩掛調整"
+            Case "歩掛調整", "一覧表表示"
                 btnCopy_Click(sender, New RoutedEventArgs)
                 Return
             Case MODE_単価契約リンク一覧
                 btnCopy_Click(sender, New RoutedEventArgs)
                 Return
-            Case "リンク一覧表示", "リンク一覧選択"
+            Case "リンク一覧表示", "リンク一覧選択", "リンク一覧設定"
             Case Else
                 _select_T_ItiranhyoList()
+                _CopyMode = CStr(CType(sender, FrameworkElement).Tag)
+                SelectIDs = _selected_T_ItiranhyoList.Select(Function(a) a.L002).ToArray
                 DialogResult = True
                 Me.Close()
                 Return
@@ -233,7 +235,7 @@ Partial Public Class ItiranhyoListView
                         grdSyosai.Height = 120
                         No3.Height = 0
                         'big.76End Case
-                    Case "リンク先設定"
+                    Case "リンク先設定", LCase("PDF読込後リンク設定"), "リンク設定一覧表"
                         grdSyosai.Height = 90
                         No0.Height = 0
                         No2.Height = 0
@@ -300,7 +302,7 @@ Partial Public Class ItiranhyoListView
                         ItiranDataGrid.Columns(0).Visibility = Visibility.Hidden
                         ItiranDataGrid.Columns(1).Visibility = Visibility.Hidden
                     'big.76End Case
-                    Case "リンク先設定"
+                    Case "リンク先設定", LCase("PDF読込後リンク設定"), "リンク設定一覧表"
                         ItiranDataGrid.Columns(0).Visibility = Visibility.Visible
                         ItiranDataGrid.Columns(1).Visibility = Visibility.Visible
                         btnCopy.Visibility = Windows.Visibility.Hidden
