@@ -10,10 +10,12 @@ Public Class Application
     Public myEventlog As SKEventLog = New SKEventLog
     Public myFileLog As SKFileLog = New SKFileLog
     ''' <summary>
-    ''' Startup stores the logs where other code can reach them and creates the log folder. Any
+    ''' Startup picks the first window, stores the logs where other code can reach them and creates the log folder. Any
     ''' failure here is written to both logs and startup continues.
     ''' </summary>
     Public Sub Application_Startup(sender As Object, e As StartupEventArgs) Handles Me.Startup
+        ' The developer window opens in place of the list window when an argument names it.
+        If e.Args.Contains("MainWindow.xaml") Then StartupUri = New Uri("MainWindow.xaml", UriKind.Relative)
         Try
 
             ' Other code can fetch the loggers by these keys without a reference to this

@@ -17,11 +17,11 @@ Partial Public Class ItiranhyoListView
         'big.74 Sub btnOK_Click(単価契約一覧表から数量書データをコピー) 2012/07/10()
         _dtStart = Now
 
-        ' 歩掛調整, 一覧表表示 and the contract link list mode (no tick columns) hand off to the copy
+        ' 歩掛調整, 一覧表表示, 検索 and the contract link list mode (no tick columns) hand off to the copy
         ' handler. Link list display, selection and setting fall through to the view model path below.
         ' Every other mode returns the rows ticked for copy or link, with the button's Tag as CopyMode.
         Select Case _Mode
-            Case "歩掛調整", "一覧表表示"
+            Case "歩掛調整", "一覧表表示", "検索"
                 btnCopy_Click(sender, New RoutedEventArgs)
                 Return
             Case MODE_単価契約リンク一覧
@@ -32,7 +32,11 @@ Partial Public Class ItiranhyoListView
                 _select_T_ItiranhyoList()
                 _CopyMode = CStr(CType(sender, FrameworkElement).Tag)
                 SelectIDs = _selected_T_ItiranhyoList.Select(Function(a) a.L002).ToArray
-                DialogResult = True
+                Try
+                    ' Throws when the window was not shown with ShowDialog, as below.
+                    DialogResult = True
+                Catch ex As Exception
+                End Try
                 Me.Close()
                 Return
         End Select

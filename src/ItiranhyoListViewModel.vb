@@ -19,8 +19,8 @@ Public Class ItiranhyoListViewModel
 
 #Region "コンストラクタ"
     ''' <summary>
-    ''' Neither the tree nor _Mode is set here, so TreeViewModel stays Nothing and the link getters
-    ''' treat this as a non-link mode.
+    ''' _Mode is not set here, so the link getters treat this as a non-link mode. The tree is built
+    ''' from _viewSource, as the other constructors build it from theirs.
     ''' </summary>
     Sub New()
         Dim obj = New ItiranhyoListSakusei("C:\Program Files\ct\sys")
@@ -33,6 +33,7 @@ Public Class ItiranhyoListViewModel
         ' searchable view, however, shows every row that was read.
         col = col.Union(obj.QueryKaisoSyori(1, 0, 1, viewsource1))
         Me._viewSource = col
+        GetTreeViewModel(col)
         _collectionView = CollectionViewSource.GetDefaultView(viewsource1.ToList)
         _search = New SearchViewModel(Of T_ItiranhyoList)(_collectionView, AddressOf ItemMatch)
 
