@@ -81,8 +81,14 @@ Partial Public Class ItiranhyoListView
                 End If
                 Dim __ItiranhyoListViewModel = New ItiranhyoListViewModel(qq)
                 Me.DataContext = __ItiranhyoListViewModel
+                ' The tree is bound again, as in Loaded, so that it shows and filters this estimate.
+                ExTreeViewKaiso.ItemsSource = __ItiranhyoListViewModel.TreeViewModel.Children
+                AddHandler __ItiranhyoListViewModel.TreeViewModel.ChildrenIsCheckBoxSelectedChanged, AddressOf TreeViewModelIsCheckBoxChanged
 
                 _DataViewSourceALL = __ItiranhyoListViewModel._viewSource
+                ' Cleared, as in CmbKouji_SelectionChanged, so that ungrouping never restores the
+                ' previous estimate's rows.
+                _DataViewSourceALL_Orignal = Nothing
 
                 _DataViewSourceALL_filter()
 
@@ -162,6 +168,9 @@ Partial Public Class ItiranhyoListView
                 End If
                 Dim __ItiranhyoListViewModel = New ItiranhyoListViewModel(qq)
                 Me.DataContext = __ItiranhyoListViewModel
+                ' The tree is bound again, as in Loaded, so that it shows and filters this estimate.
+                ExTreeViewKaiso.ItemsSource = __ItiranhyoListViewModel.TreeViewModel.Children
+                AddHandler __ItiranhyoListViewModel.TreeViewModel.ChildrenIsCheckBoxSelectedChanged, AddressOf TreeViewModelIsCheckBoxChanged
 
                 _DataViewSourceALL = __ItiranhyoListViewModel._viewSource
                 ' Cleared so that an ungrouped snapshot from the previously shown estimate is

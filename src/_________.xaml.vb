@@ -283,8 +283,8 @@ Partial Public Class ItiranhyoListView
         Me.区分ImageColumn.SortMemberPath = "区分アイコン記号"
 
         No2.Height = 30.0
-        ' Collapsing row 1 of No2 hides the 明細種類 check boxes, which sit in that row. No2's height of
-        ' 30 then matches row 0 alone.
+        ' Row 0 of No2 holds the 区分 and 明細種類 check boxes; collapsing row 1 makes No2's height of
+        ' 30 match row 0 alone.
         No2.RowDefinitions(1).Height = New GridLength(0)
         grdSyosai.Height = 100.0
 
