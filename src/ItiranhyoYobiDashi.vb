@@ -2350,6 +2350,10 @@ Public Class ItiranhyoYobidashi
                         End If
                         Return 1
                     Else
+                        ' 中止 saves nothing, but the lock taken for the estimate is released.
+                        If mode = "広島低入札経費調整" Then
+                            UpdateMDB排他Flag(clsKeihiTyouseiList.SekkeisyoDataTableName, Workgroup_Sekkeisyono, WorkSekisanNo, data)
+                        End If
                         Return 0
                     End If
 

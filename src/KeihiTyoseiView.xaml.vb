@@ -698,17 +698,18 @@ Public Class KeihiTyoseiView
                 MessageBox.Show("選択した明細のレベルには行挿入できません。", "確認")
                 Exit Sub
             End If
-            ' Walks up from the target's parent to the root. If the copied or cut row is any
-            ' ancestor, pasting would put it inside its own subtree, so it is refused. Only the
-            ' ancestors are compared, not the target row itself.
-            Dim copyActiveItem As T_Keihi = currentitem
-            Do
-                copyActiveItem = copyActiveItem.ParentKeihiMeisai
-                If copyActiveItem IsNot Nothing AndAlso copyActiveItem.Equals(myViewmodel.CopyKeihiMeisai) Then
+            ' Walks up to the root. If the copied or cut row is any ancestor, pasting would put it
+            ' inside its own subtree, so it is refused. A cut row is taken out of the list before
+            ' it is inserted, so for a cut the walk starts at the target row itself; a copy may be
+            ' pasted onto its own row, so for a copy it starts at the target's parent.
+            Dim copyActiveItem As T_Keihi = If(myViewmodel.IsCutMode, currentitem, currentitem.ParentKeihiMeisai)
+            Do While copyActiveItem IsNot Nothing
+                If copyActiveItem.Equals(myViewmodel.CopyKeihiMeisai) Then
                     MessageBox.Show("コピーする明細の下位階層明細には行挿入できません。", "確認")
                     Exit Sub
                 End If
-            Loop While copyActiveItem IsNot Nothing
+                copyActiveItem = copyActiveItem.ParentKeihiMeisai
+            Loop
 
             ' If a row is held but the mode is None, nothing is pasted.
             If (myViewmodel.IsCopyMode OrElse myViewmodel.IsCutMode) Then
