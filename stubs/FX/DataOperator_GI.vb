@@ -1,14 +1,17 @@
 ' Stand-in for the host's FX.DataOperator_GI (not to be had): lets the user choose another estimate. A file
 ' dialog picks the estimate file; the estimates in it are the (工事No = L000, 積算No = L001) pairs of its
 ' T031 table (U031 in a work file); with more than one, a list picks one.
-' On this machine the estimate files are SQLite files (as for the program's OleDb stand-in), read
-' through Mono.Data.Sqlite; on Windows they would be Access files, which this stand-in does not read:
-' it is kept simple on purpose.
+' Where the program's OleDb stand-in is built in (non-Windows, SQLITE), the estimate files are SQLite files,
+' read through Mono.Data.Sqlite; on Windows they are Access files, read through the framework's OleDb.
 Imports System.Data.Common
 Imports System.IO
 Imports System.Windows
 Imports System.Windows.Controls
+#If SQLITE Then
 Imports Mono.Data.Sqlite
+#Else
+Imports System.Data.OleDb
+#End If
 
 Namespace FX
     Public Class DataOperator_GI
@@ -45,12 +48,22 @@ Namespace FX
             Dim result As New List(Of Integer())
             Dim builder As New DbConnectionStringBuilder
             builder("Data Source") = file
+#If SQLITE Then
             builder("Read Only") = True
             Using conn As New SqliteConnection(builder.ConnectionString)
+#Else
+            builder("Provider") = "Microsoft.Jet.OLEDB.4.0"
+            builder("Mode") = "Read"
+            Using conn As New OleDbConnection(builder.ConnectionString)
+#End If
                 conn.Open()
                 Using cmd = conn.CreateCommand()
+#If SQLITE Then
                     cmd.CommandText = "SELECT name FROM sqlite_master WHERE type = 'table' AND name IN ('T031', 'U031') ORDER BY name"
                     Dim table = CStr(cmd.ExecuteScalar())
+#Else
+                    Dim table = {"T031", "U031"}.FirstOrDefault(Function(name) conn.GetOleDbSchemaTable(OleDbSchemaGuid.Tables, {Nothing, Nothing, name, "TABLE"}).Rows.Count > 0)
+#End If
                     If String.IsNullOrEmpty(table) Then Return result
                     cmd.CommandText = "SELECT DISTINCT L000, L001 FROM " & table & " ORDER BY L000, L001"
                     Using reader = cmd.ExecuteReader()

@@ -15,18 +15,9 @@ Namespace Global.System.Data.OleDb
         Public Sub New()
         End Sub
 
-        Public Sub New(cmdText As String)
-            CommandText = cmdText
-        End Sub
-
         Public Sub New(cmdText As String, connection As OleDbConnection)
             CommandText = cmdText
             _connection = connection
-        End Sub
-
-        Public Sub New(cmdText As String, connection As OleDbConnection, transaction As OleDbTransaction)
-            Me.New(cmdText, connection)
-            _transaction = transaction
         End Sub
 
         Public Overrides Property CommandText As String = ""

@@ -18,10 +18,6 @@ Namespace Global.System.Data.OleDb
             Me.New(New OleDbCommand(selectCommandText, selectConnection))
         End Sub
 
-        Public Sub New(selectCommandText As String, selectConnectionString As String)
-            Me.New(selectCommandText, New OleDbConnection(selectConnectionString))
-        End Sub
-
         Public Shadows Property SelectCommand As OleDbCommand
             Get
                 Return CType(MyBase.SelectCommand, OleDbCommand)

@@ -1,10 +1,14 @@
 ' Stand-in for the maker's SkClasses.Common.Access (not to be had): builds the OLE DB connection strings
 ' of the Access (Jet 4) databases and tells whether a table exists in one.
-' On this machine the program's OleDb stand-in opens the file named by "Data Source" as a SQLite file,
-' so TableExists reads that file through Mono.Data.Sqlite. On Windows that file would be an .mdb, which
-' this stand-in does not read: it is kept simple on purpose.
+' Where the program's OleDb stand-in is built in (non-Windows, SQLITE), it opens the file named by "Data Source"
+' as a SQLite file, so TableExists reads that file through Mono.Data.Sqlite; on Windows it reads the .mdb
+' through the framework's OleDb.
 Imports System.Data.Common
+#If SQLITE Then
 Imports Mono.Data.Sqlite
+#Else
+Imports System.Data.OleDb
+#End If
 
 Namespace SkClasses.Common
     Public Class Access
@@ -37,6 +41,12 @@ Namespace SkClasses.Common
         ''' that name (compared without case, as Jet does).
         ''' </summary>
         Public Function TableExists(tableName As String, connectionString As String) As Boolean
+#If Not SQLITE Then
+            Using conn As New OleDbConnection(connectionString)
+                conn.Open()
+                Return conn.GetOleDbSchemaTable(OleDbSchemaGuid.Tables, {Nothing, Nothing, tableName, "TABLE"}).Rows.Count > 0
+            End Using
+#Else
             Dim jet As New DbConnectionStringBuilder With {.ConnectionString = connectionString}
             Dim sqlite As New DbConnectionStringBuilder
             sqlite("Data Source") = jet("Data Source")
@@ -49,6 +59,7 @@ Namespace SkClasses.Common
                     Return CLng(cmd.ExecuteScalar()) > 0
                 End Using
             End Using
+#End If
         End Function
     End Class
 End Namespace

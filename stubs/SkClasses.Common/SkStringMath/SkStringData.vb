@@ -5,18 +5,18 @@ Namespace SkClasses.Common.SkStringMath
     Public Class SkStringData
         ''' <summary>
         ''' The value of the first entry whose whole key is key (the text after "key="), or "" when
-        ''' there is none. Keys are compared with case.
+        ''' there is none. Keys are compared ignoring case.
         ''' </summary>
         Public Function PrmGet(text As String, key As String, Optional separator As String = ";") As String
             If String.IsNullOrEmpty(text) Then Return ""
             For Each entry In text.Split(New String() {separator}, StringSplitOptions.None)
-                If entry.StartsWith(key & "=", StringComparison.Ordinal) Then Return entry.Substring(key.Length + 1)
+                If entry.StartsWith(key & "=", StringComparison.OrdinalIgnoreCase) Then Return entry.Substring(key.Length + 1)
             Next
             Return ""
         End Function
 
         ''' <summary>
-        ''' text with the entry keyValue ("key=value") in place of the first entry of that key, or
+        ''' text with the entry keyValue ("key=value") in place of the first entry of that key (ignoring case), or
         ''' added at the end when the key is not there.
         ''' </summary>
         Public Function PrmSet(text As String, keyValue As String, Optional separator As String = ";") As String
@@ -24,7 +24,7 @@ Namespace SkClasses.Common.SkStringMath
             Dim prefix = keyValue.Substring(0, keyValue.IndexOf("="c) + 1)
             Dim entries = text.Split(New String() {separator}, StringSplitOptions.None)
             For i = 0 To entries.Length - 1
-                If entries(i).StartsWith(prefix, StringComparison.Ordinal) Then
+                If entries(i).StartsWith(prefix, StringComparison.OrdinalIgnoreCase) Then
                     entries(i) = keyValue
                     Return String.Join(separator, entries)
                 End If

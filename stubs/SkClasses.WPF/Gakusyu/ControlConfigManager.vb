@@ -66,9 +66,9 @@ Namespace SkClasses.WPF.Gakusyu
                 Dim grid = DirectCast(element, DataGrid)
                 For i = 0 To grid.Columns.Count - 1
                     Dim column = grid.Columns(i)
-                    add(ColumnKey(column, i), "Width", LengthConverter.ConvertToInvariantString(column.Width))
-                    add(ColumnKey(column, i), "DisplayIndex", column.DisplayIndex.ToString(CultureInfo.InvariantCulture))
-                    add(ColumnKey(column, i), "Visibility", column.Visibility.ToString())
+                    add(ColumnKey(grid, i), "Width", LengthConverter.ConvertToInvariantString(column.Width))
+                    add(ColumnKey(grid, i), "DisplayIndex", column.DisplayIndex.ToString(CultureInfo.InvariantCulture))
+                    add(ColumnKey(grid, i), "Visibility", column.Visibility.ToString())
                 Next
             End If
             Return result
@@ -101,7 +101,7 @@ Namespace SkClasses.WPF.Gakusyu
         Friend Shared Sub ApplyColumns(grid As DataGrid, configs As IEnumerable(Of ControlPropertyConfig))
             For i = 0 To grid.Columns.Count - 1
                 Dim column = grid.Columns(i)
-                Dim key = ColumnKey(column, i)
+                Dim key = ColumnKey(grid, i)
                 For Each config In configs.Where(Function(c) c.ColumnName = key)
                     Select Case config.PropertyName
                         Case "Width" : column.Width = CType(LengthConverter.ConvertFromInvariantString(config.Value), DataGridLength)
@@ -114,10 +114,18 @@ Namespace SkClasses.WPF.Gakusyu
             Next
         End Sub
 
-        ''' <summary>A column's key: its DataGridColumnUI.ColumnName, else its header text, else "#" and its index.</summary>
-        Friend Shared Function ColumnKey(column As DataGridColumn, index As Integer) As String
+        ''' <summary>
+        ''' The key of the grid's column at index: its DataGridColumnUI.ColumnName, else its x:Name (found in the
+        ''' name scope of the XAML that holds the grid; a column has no Name of its own), else "#" and its index.
+        ''' </summary>
+        Friend Shared Function ColumnKey(grid As DataGrid, index As Integer) As String
+            Dim column = grid.Columns(index)
             Dim name = DataGridColumnUI.GetColumnName(column)
-            If String.IsNullOrEmpty(name) Then name = TryCast(column.Header, String)
+            Dim scope As DependencyObject = grid
+            Do Until scope Is Nothing OrElse NameScope.GetNameScope(scope) IsNot Nothing
+                scope = LogicalTreeHelper.GetParent(scope)
+            Loop
+            If String.IsNullOrEmpty(name) AndAlso scope IsNot Nothing Then name = TryCast(NameScope.GetNameScope(scope), NameScope)?.FirstOrDefault(Function(entry) entry.Value Is column).Key
             Return If(String.IsNullOrEmpty(name), "#" & index, name)
         End Function
 

@@ -15,8 +15,8 @@ Namespace SkClasses.WPF.Gakusyu
             Dim list As New StackPanel
             For i = 0 To grid.Columns.Count - 1
                 Dim column = grid.Columns(i)
-                Dim row = (ControlConfigManager.ColumnKey(column, i), column,
-                           New CheckBox With {.Content = If(column.Header, ControlConfigManager.ColumnKey(column, i)), .Width = 180, .IsChecked = column.Visibility = Visibility.Visible},
+                Dim row = (ControlConfigManager.ColumnKey(grid, i), column,
+                           New CheckBox With {.Content = If(column.Header, ControlConfigManager.ColumnKey(grid, i)), .Width = 180, .IsChecked = column.Visibility = Visibility.Visible},
                            New TextBox With {.Width = 70, .Text = converter.ConvertToInvariantString(column.Width)})
                 rows.Add(row)
                 Dim line As New StackPanel With {.Orientation = Orientation.Horizontal, .Margin = New Thickness(2)}
