@@ -46,7 +46,8 @@ Public Class T_MeisaiForTankaTyousei
         Get
             If Not _IsTankaLoaded Then
                 If IsSenyoTankaMeisai Then
-                    _調整単価 = If(区分 = "D", SenyoTanka.GetTankaT010単価(A001), SenyoTanka.GetSonryoTankaT020指定単価(A001, 単位))
+                    ' 損料の供用日は日と同じ C015 に書かれるので、日として読む
+                    _調整単価 = If(区分 = "D", SenyoTanka.GetTankaT010単価(A001), SenyoTanka.GetSonryoTankaT020指定単価(A001, If(単位 = "供用日", "日", 単位)))
                 Else
                     Dim decA053 As Decimal
                     _調整単価 = If(Decimal.TryParse(GetValue(Of String)(OriginalDataRow, "A053", ""), decA053), decA053, CType(Nothing, Decimal?))
@@ -99,7 +100,7 @@ Public Class T_MeisaiForTankaTyousei
         Get
             Dim Mae As Decimal? = Nothing
             If IsSenyoTankaMeisai Then
-                Mae = If(区分 = "D", SenyoTanka.GetTankaT010調整前単価(A001), SenyoTanka.GetSonryoTankaT020調整前単価(A001, 単位))
+                Mae = If(区分 = "D", SenyoTanka.GetTankaT010調整前単価(A001), SenyoTanka.GetSonryoTankaT020調整前単価(A001, If(単位 = "供用日", "日", 単位)))
             ElseIf C034 <> 0 Then
                 Mae = C034
             End If
@@ -156,9 +157,9 @@ Public Class T_MeisaiForTankaTyousei
         Return CType(MyBase.GetLinkMeisaiClone(intNewLinkID, GroupMeisais), T_MeisaiForTankaTyousei)
     End Function
 
-    ''' <summary>指定単価が他の明細で変わったとき：調整単価を読み直して知らせる</summary>
+    ''' <summary>指定単価が他の明細で変わったとき：T010/T020 に単価を持つ明細は調整単価を読み直し、知らせる</summary>
     Public Sub TankaRefresh()
-        _IsTankaLoaded = False
+        If IsSenyoTankaMeisai Then _IsTankaLoaded = False
         OnPropertyChanged("調整単価")
         OnPropertyChanged("調整金額")
         OnPropertyChanged("調整総括金額")

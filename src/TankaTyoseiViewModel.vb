@@ -16,6 +16,7 @@ Public Class TankaTyoseiViewModel
             ' the grid reads the live items.
             enumViewSource = value
             OnPropertyChanged("TotalKingaku")
+            OnPropertyChanged("TotalTyoseiKingaku")
         End Set
         Get
             Return _view
@@ -133,6 +134,7 @@ Public Class TankaTyoseiViewModel
     Public Sub SetTotalKingaku(ByVal decKingaku As Decimal)
         _TotalKingaku = decKingaku
         OnPropertyChanged("TotalKingaku")
+        OnPropertyChanged("TotalTyoseiKingaku")
         OnPropertyChanged("Sagaku")
     End Sub
 

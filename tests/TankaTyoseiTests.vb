@@ -190,6 +190,35 @@ Public Class TankaTyoseiTests
         Assert.Equal({"2012年度/Z001/20120401", "見積単価/Z001/20120401"}, asked)
     End Sub
 
+    ''' <summary>Estimate 7's 損料 rows in h, 日 and 供用日 (each its own code, priced tanka) on the T020 the file holds.</summary>
+    Private Shared Function SonryoRows(adapter As DataSet_SekkeisyoTableAdapters.T020TableAdapter, tanka As Decimal, ByRef tankas As T_ShiteiTankas) As T_MeisaiForTankaTyousei()
+        Dim t020 As New DataSet_Sekkeisyo.T020DataTable
+        adapter.FillBy_SekkeisyoID(t020, 7)
+        tankas = New T_ShiteiTankas(7, New DataSet_Sekkeisyo.T010DataTable, t020)
+        Dim rows = {"h", "日", "供用日"}.Select(Function(tani) Meisai("H", "H-" & tani, tanka, 1, tani:=tani)).ToArray
+        For Each m In rows
+            m.SenyoTanka = tankas
+        Next
+        Return rows
+    End Function
+
+    <Fact>
+    Public Sub SonryoPriceSetTwiceIsSavedAndReadBackByUnitAfterReopening()
+        Dim adapter As New DataSet_SekkeisyoTableAdapters.T020TableAdapter
+        adapter.Connection.ConnectionString = SqliteFiles.Create(New DataSet_Sekkeisyo.T020DataTable)
+        Dim tankas As T_ShiteiTankas = Nothing
+        For Each m In SonryoRows(adapter, 500D, tankas)
+            m.調整単価 = 7D
+            m.調整単価 = 700D
+        Next
+        ' Saved as SenyoTankaUpdate does; reopened with the rows priced at the adjusted price.
+        tankas.T020DataTableUpdate()
+        adapter.Update(tankas.T020DataTable)
+        Dim reopened = SonryoRows(adapter, 700D, tankas)
+        Assert.Equal({700D, 700D, 700D}, reopened.Select(Function(m) m.調整単価.Value))
+        Assert.Equal({500D, 500D, 500D}, reopened.Select(Function(m) m.調整前単価))
+    End Sub
+
     <Fact>
     Public Sub BidPriceOfABasePriceGoesToT010AndRowsOfTheSameCodeFollow()
         Dim t010 As New DataSet_Sekkeisyo.T010DataTable
@@ -199,16 +228,20 @@ Public Class TankaTyoseiTests
         Dim second = Meisai("D", "K1", 1200D, 3)
         Dim other = Meisai("D", "K2", 100D, 1)
         Dim sonryo = Meisai("H", "H1", 700D, 10, tani:="h")
-        For Each m In {first, second, other, sonryo}
+        Dim quoted = Meisai("D", "K1", 1200D, 1, saiyo:="見積単価")
+        For Each m In {first, second, other, sonryo, quoted}
             m.SenyoTanka = tankas
         Next
         Dim vm As New TankaTyoseiViewModel
-        vm.ViewSourceSet({first, second, other, sonryo})
+        vm.ViewSourceSet({first, second, other, sonryo, quoted})
         Dim changed As New List(Of String)
         AddHandler vm.PropertyChanged, Sub(s, e) changed.Add(e.PropertyName)
 
         Assert.Null(second.調整単価)
+        ' A quoted price of the same code is kept on its row and stays when the T010 price changes.
+        quoted.調整単価 = 1250D
         first.調整単価 = 1500D
+        Assert.Equal(1250D, quoted.調整単価)
         Assert.Equal(1500D, tankas.GetTankaT010単価("K1"))
         Assert.Equal(1200D, tankas.GetTankaT010調整前単価("K1"))
         Assert.Equal(1500D, second.調整単価)
@@ -217,7 +250,7 @@ Public Class TankaTyoseiTests
         Assert.Contains("TotalTyoseiKingaku", changed)
         sonryo.調整単価 = 650D
         Assert.Equal(650D, tankas.GetSonryoTankaT020指定単価("H1", "h"))
-        Assert.Equal(2 * 1500D + 3 * 1500D + 100D + 6500D, vm.TotalTyoseiKingaku)
+        Assert.Equal(2 * 1500D + 3 * 1500D + 100D + 6500D + 1250D, vm.TotalTyoseiKingaku)
 
         ' With the bid price cleared the row falls back to the price before adjustment.
         first.調整単価 = Nothing
@@ -272,7 +305,10 @@ Public Class TankaTyoseiTests
             m.SenyoTanka = tankas
         Next
         Dim vm As New TankaTyoseiViewModel
+        Dim changed As New List(Of String)
+        AddHandler vm.PropertyChanged, Sub(s, e) changed.Add(e.PropertyName)
         vm.ViewSourceSet({zairyo, roumu, syozappi, kyoutuu})
+        Assert.Contains("TotalTyoseiKingaku", changed)
 
         vm.RoumuhiChecked = False
         Dim shown = vm.DataGridViewSource.ToArray
@@ -284,7 +320,9 @@ Public Class TankaTyoseiTests
         Dim jougen As New KeihiTyosei.KeihiSyukeiData(KeihiTyosei.KingakuDataType.上限金額) With {.工事費ID = 0, .直接工事費 = 2000D}
         Dim tyousei As New KeihiTyosei.KeihiSyukeiData(KeihiTyosei.KingakuDataType.調整金額) With {.工事費ID = 0}
         vm.SekkeisyoSyukeiDataList = New List(Of KeihiTyosei.KeihiSyukeiData) From {jougen, tyousei}
+        changed.Clear()
         vm.SekkeisyoKakakuUpdate()
+        Assert.Contains("TotalTyoseiKingaku", changed)
         Assert.Equal(2000D, vm.TotalKingaku)
         Assert.Equal(2000D - 1600D, vm.Sagaku)
         zairyo.調整単価 = 50D

@@ -112,15 +112,14 @@ Public Class T_ShiteiTankas
             .Item("A000") = strA000
             If NewTanka.HasValue Then
                 .Item("C010") = NewTanka.Value
-                ' Only the four spellings of "h" copy the price to C014, and only "供用日" copies it
-                ' to C015. "日" and any other unit set C010 alone. A010 always stores the unit as
+                ' Only the four spellings of "h" copy the price to C014, and only "供用日" and "日"
+                ' copy it to C015. Any other unit sets C010 alone. A010 always stores the unit as
                 ' given.
                 Select Case T020Tani
                     Case "h", "ｈ", "H", "Ｈ"
                         .Item("C014") = NewTanka.Value
-                    Case "供用日"
+                    Case "供用日", "日"
                         .Item("C015") = NewTanka.Value
-                    Case "日"
                 End Select
 
             Else

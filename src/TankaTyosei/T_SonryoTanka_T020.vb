@@ -47,9 +47,9 @@ Partial Public Class T_SonryoTanka_T020
         End Set
     End Property
     ''' <summary>
-    ''' Maps each unit to a price column and its date. m3 goes to C010/D010, m to C011/D011, m2 to
-    ''' C012/D012, t to C013/D013, h to C014/D014, and 日 to C015/D015. Any other string, including
-    ''' "Ｈ" or "供用日", changes nothing.
+    ''' Maps each unit to a price column. m3 goes to C010, m to C011, m2 to C012, t to C013, h to
+    ''' C014, and 日 and 供用日 to C015; each stamps D010. Any other string, including "Ｈ", changes
+    ''' nothing.
     ''' </summary>
     Public Sub SetTankaValue(ByVal Tani As String, ByVal Tanka As Decimal?)
         Select Case Tani
@@ -59,7 +59,7 @@ Partial Public Class T_SonryoTanka_T020
             Case "m" : Me.単価 = Tanka
             Case "t" : Me.単価3 = Tanka
             Case "h" : Me.時間当り = Tanka
-            Case "日" : Me.供用日 = Tanka
+            Case "日", "供用日" : Me.供用日 = Tanka
 
         End Select
     End Sub
@@ -147,7 +147,7 @@ Partial Public Class T_SonryoTanka_T020
 
         End Get
         Set(ByVal value As Date?)
-            ' Sets only D010. The dates D011 to D015 are stamped by their own price setters.
+            ' Sets only D010, which every price setter also stamps.
             Me.InitRowNo()
             If Me.T020Row Is Nothing Then
                 Return
@@ -172,8 +172,7 @@ Partial Public Class T_SonryoTanka_T020
 
     End Property
     ''' <summary>
-    ''' Each price column has its own date column, so the stamps show which unit's price changed and
-    ''' when.
+    ''' Every price column stamps D010, the one date column of T020.
     ''' </summary>
     Public Property 単価() As Decimal?
         Get
@@ -191,7 +190,7 @@ Partial Public Class T_SonryoTanka_T020
                 '値が無ければ削除対象にする
                 If Not Me.T020Row.IsNull("C011") Then
                     Me.T020Row.Item("C011") = DBNull.Value
-                    Me.T020Row.Item("D011") = Now
+                    Me.T020Row.Item("D010") = Now
                 End If
                 Me.IsDeleteState = True
                 Return
@@ -200,7 +199,7 @@ Partial Public Class T_SonryoTanka_T020
 
             If Me.T020Row.IsNull("C011") OrElse Me.T020Row.Item("C011") <> value Then
                 Me.T020Row.Item("C011") = value
-                Me.T020Row.Item("D011") = Now
+                Me.T020Row.Item("D010") = Now
             End If
             Me.IsDeleteState = False
 
@@ -223,7 +222,7 @@ Partial Public Class T_SonryoTanka_T020
                 '値が無ければ削除対象にする
                 If Not Me.T020Row.IsNull("C012") Then
                     Me.T020Row.Item("C012") = DBNull.Value
-                    Me.T020Row.Item("D012") = Now
+                    Me.T020Row.Item("D010") = Now
                 End If
                 Me.IsDeleteState = True
                 Return
@@ -232,7 +231,7 @@ Partial Public Class T_SonryoTanka_T020
 
             If Me.T020Row.IsNull("C012") OrElse Me.T020Row.Item("C012") <> value Then
                 Me.T020Row.Item("C012") = value
-                Me.T020Row.Item("D012") = Now
+                Me.T020Row.Item("D010") = Now
             End If
             Me.IsDeleteState = False
 
@@ -255,7 +254,7 @@ Partial Public Class T_SonryoTanka_T020
                 '値が無ければ削除対象にする
                 If Not Me.T020Row.IsNull("C013") Then
                     Me.T020Row.Item("C013") = DBNull.Value
-                    Me.T020Row.Item("D013") = Now
+                    Me.T020Row.Item("D010") = Now
                 End If
                 Me.IsDeleteState = True
                 Return
@@ -264,7 +263,7 @@ Partial Public Class T_SonryoTanka_T020
 
             If Me.T020Row.IsNull("C013") OrElse Me.T020Row.Item("C013") <> value Then
                 Me.T020Row.Item("C013") = value
-                Me.T020Row.Item("D013") = Now
+                Me.T020Row.Item("D010") = Now
             End If
             Me.IsDeleteState = False
 
@@ -287,7 +286,7 @@ Partial Public Class T_SonryoTanka_T020
                 '値が無ければ削除対象にする
                 If Not Me.T020Row.IsNull("C014") Then
                     Me.T020Row.Item("C014") = DBNull.Value
-                    Me.T020Row.Item("D014") = Now
+                    Me.T020Row.Item("D010") = Now
                 End If
                 Me.IsDeleteState = True
                 Return
@@ -296,7 +295,7 @@ Partial Public Class T_SonryoTanka_T020
 
             If Me.T020Row.IsNull("C014") OrElse Me.T020Row.Item("C014") <> value Then
                 Me.T020Row.Item("C014") = value
-                Me.T020Row.Item("D014") = Now
+                Me.T020Row.Item("D010") = Now
             End If
             Me.IsDeleteState = False
 
@@ -321,7 +320,7 @@ Partial Public Class T_SonryoTanka_T020
                 '値が無ければ削除対象にする
                 If Not Me.T020Row.IsNull("C015") Then
                     Me.T020Row.Item("C015") = DBNull.Value
-                    Me.T020Row.Item("D015") = Now
+                    Me.T020Row.Item("D010") = Now
                 End If
                 Me.IsDeleteState = True
                 Return
@@ -330,7 +329,7 @@ Partial Public Class T_SonryoTanka_T020
 
             If Me.T020Row.IsNull("C015") OrElse Me.T020Row.Item("C015") <> value Then
                 Me.T020Row.Item("C015") = value
-                Me.T020Row.Item("D015") = Now
+                Me.T020Row.Item("D010") = Now
             End If
             Me.IsDeleteState = False
 
