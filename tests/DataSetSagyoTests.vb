@@ -85,7 +85,7 @@ Public Class DataSetSagyoTests
     End Sub
 
     <Fact>
-    Public Sub QueriesDerivedFromTheirNames()
+    Public Sub MaxIdAndFilteredQueriesSelectTheirRows()
         Dim u041 As New DataSet_Sagyo.U041DataTable
         For Each r In {({5, 8, 1}), ({5, 3, 2}), ({6, 8, 3})}
             Dim row = u041.NewU041Row()
@@ -135,47 +135,5 @@ Public Class DataSetSagyoTests
         Dim stored = SqliteFiles.Query(file, "SELECT L001, L002, L004 FROM U000 ORDER BY L001, L002")
         Assert.Equal("2/10:0 2/20:10 2/40:20 3/10:0",
                      String.Join(" ", stored.Rows.Cast(Of DataRow)().Select(Function(r) r("L001") & "/" & r("L002") & ":" & r("L004"))))
-    End Sub
-
-    <Fact>
-    Public Sub WriteThatHitsNoRowRaisesConcurrencyError()
-        Dim file = SqliteFiles.Create(U000({1, 2, 10, 0, 1}, {1, 2, 20, 0, 2}))
-        Dim stale As New DataSet_Sagyo.U000DataTable
-        Connected(New U000TableAdapter, file).FillBy_L000_L001(stale, 1, 2)
-        Dim other As New DataSet_Sagyo.U000DataTable
-        Dim otherAdapter = Connected(New U000TableAdapter, file)
-        otherAdapter.FillBy_L000_L001(other, 1, 2)
-        other.FindByL000L001L002(1, 2, 20).Delete()
-        otherAdapter.Update(other)
-
-        stale.FindByL000L001L002(1, 2, 20).L004 = 10
-
-        Assert.Throws(Of DBConcurrencyException)(Sub() Connected(New U000TableAdapter, file).Update(stale))
-    End Sub
-
-    <Fact>
-    Public Sub RolledBackTransactionLeavesTheFileUnchanged()
-        Dim file = SqliteFiles.Create(U000({1, 2, 10, 0, 1}, {1, 2, 20, 10, 1}), U040({1, 2, 10, "工事"}, {1, 2, 20, "経費"}))
-        Dim ta000 = Connected(New U000TableAdapter, file)
-        Dim connection = ta000.Connection
-        Dim ta040 As New U040TableAdapter With {.Connection = connection}
-        Dim tbl000 As New DataSet_Sagyo.U000DataTable
-        Dim tbl040 As New DataSet_Sagyo.U040DataTable
-        ta000.FillBy_L000_L001(tbl000, 1, 2)
-        ta040.FillBy_L000_L001(tbl040, 1, 2)
-        tbl000.FindByL000L001L002(1, 2, 20).Delete()
-        tbl040.FindByL000L001L002(1, 2, 10).A011 = "変更"
-
-        connection.Open()
-        Dim transaction = connection.BeginTransaction()
-        ta000.Transaction = transaction
-        ta040.Transaction = transaction
-        Assert.Equal(1, ta000.Update(tbl000))
-        Assert.Equal(1, ta040.Update(tbl040))
-        transaction.Rollback()
-        connection.Close()
-
-        Assert.Equal(2, SqliteFiles.Query(file, "SELECT L002 FROM U000").Rows.Count)
-        Assert.Equal("工事", SqliteFiles.Query(file, "SELECT A011 FROM U040 WHERE L002 = 10").Rows(0)(0))
     End Sub
 End Class

@@ -1,8 +1,8 @@
 Imports DORVEVIA.Sentaku.KeihiTyosei
 
 ''' <summary>
-''' The expense adjustment data (jobs J5/J6): totals and differences of the summary rows, the items'
-''' parameter text and input errors, and the item tree made from category rows.
+''' The expense adjustment and category editing data: totals and differences of the summary rows, the
+''' items' parameter text and input errors, and the item tree made from category rows.
 ''' </summary>
 Public Class KeihiTyoseiTests
     Private Shared Function Syukei(type As KingakuDataType, kojihiID As Integer, 直工 As Decimal, 共通 As Decimal, 現場 As Decimal, 一般 As Decimal) As KeihiSyukeiData

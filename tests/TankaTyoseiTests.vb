@@ -55,14 +55,13 @@ Public Class TankaTyoseiTests
     Public Sub KisoTankaIsFoundThroughS000AndEmptyOrMissingPricesAreToldApart()
         Dim sakusei As New TankaSakusei(CtsysFolder())
 
-        ' Only the standard rows (L000 = 0) count; the second read comes from the cached adapter.
-        For Each dummy In {1, 2}
-            Dim found = sakusei.GetKisoTankaData("T110_2012", "Z001")
-            Assert.True(found.Has単価Value)
-            Assert.Equal(1200D, found.単価)
-            Assert.Equal("T110_2012", found.TableName)
-        Next
+        ' Only the standard rows (L000 = 0) count.
+        Dim found = sakusei.GetKisoTankaData("T110_2012", "Z001")
+        Assert.True(found.Has単価Value)
+        Assert.Equal(1200D, found.単価)
+        Assert.Equal("T110_2012", found.TableName)
 
+        ' Later reads of the table reuse its adapter with the new code: Z002 finds its own empty row.
         Dim empty = sakusei.GetKisoTankaData("T110_2012", "Z002")
         Assert.False(empty.Has単価Value)
         Assert.NotNull(empty.OriginalDataRow)
@@ -71,9 +70,9 @@ Public Class TankaTyoseiTests
         Assert.True(missing.IsLoaded)
         Assert.Null(missing.OriginalDataRow)
 
-        ' A table S000 does not list, or one its file does not hold, is an error.
-        Assert.ThrowsAny(Of Exception)(Function() sakusei.GetKisoTankaData("T110_NONE", "Z001"))
-        Assert.ThrowsAny(Of Exception)(Function() sakusei.GetKisoTankaData("T110_GONE", "Z001"))
+        ' A table S000 does not list names no file; one its file does not hold fails in the query.
+        Assert.Throws(Of FileNotFoundException)(Function() sakusei.GetKisoTankaData("T110_NONE", "Z001"))
+        Assert.Throws(Of Mono.Data.Sqlite.SqliteException)(Function() sakusei.GetKisoTankaData("T110_GONE", "Z001"))
     End Sub
 
     <Fact>

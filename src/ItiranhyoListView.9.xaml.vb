@@ -4,9 +4,8 @@ Imports System.Windows.Input
 Imports SkClasses.WPF.Gakusyu
 
 ''' <summary>
-''' The members of the list window that its other parts call and that were missing: the results
-''' read by the caller after ShowDialog, the button and grid handlers, the filters and the layout
-''' memory.
+''' The list window's results read by the caller after ShowDialog, its button and grid handlers, its
+''' filters and its layout memory.
 ''' </summary>
 Partial Public Class ItiranhyoListView
 
@@ -162,21 +161,12 @@ Partial Public Class ItiranhyoListView
 
     ''' <summary>
     ''' Called by the caller before ShowDialog: the window's layout is remembered per view and mode
-    ''' in the program kind's folder. The default layout is the saved default, else the window and
-    ''' grid as the mode has set them up. Without this call the layout is neither loaded nor saved.
+    ''' in the program kind's folder. Without this call the layout is neither loaded nor saved.
     ''' </summary>
     Public Sub ControlConfigIntializeForm()
         Try
             Dim _vm As New H2Classes.ViewModel.ViewModel_Path
             _GakusyuSaveDirectoryPath = System.IO.Path.Combine(_vm.getOEM_Registry_Name_Folder(_Prokubu), "ConfigData", "H2Sentaku")
-            Dim myViewName As String = If(String.IsNullOrEmpty(Me.Name), Me.GetType.Name, Me.Name)
-            Dim ctrlCon As New ControlConfigManager
-            Dim DefaultConfig = ctrlCon.GetDefaultConfig(myViewName, _Mode, _GakusyuSaveDirectoryPath, "")
-            If DefaultConfig.Count = 0 Then
-                DefaultConfig = ctrlCon.GetEnumControlPropertyConfig(myViewName, _Mode, Me)
-                DefaultConfig = DefaultConfig.Union(ctrlCon.GetEnumControlPropertyConfig(myViewName, _Mode, ItiranDataGrid))
-            End If
-            _defultConfigSource = DefaultConfig.ToArray
             _blnIntializedForm = True
         Catch ex As Exception
             If App_Properties.myEventlog IsNot Nothing Then App_Properties.myEventlog.WriteEntry(ex.ToString, EventLogEntryType.Warning, 3)
