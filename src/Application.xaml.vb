@@ -10,8 +10,8 @@ Public Class Application
     Public myEventlog As SKEventLog = New SKEventLog
     Public myFileLog As SKFileLog = New SKFileLog
     ''' <summary>
-    ''' Startup picks the first window, stores the logs where other code can reach them and creates the log folder. Any
-    ''' failure here is written to both logs and startup continues.
+    ''' Startup picks the first window, stores the logs where other code can reach them and creates
+    ''' the log folder. Any failure here is written to both logs and startup continues.
     ''' </summary>
     Public Sub Application_Startup(sender As Object, e As StartupEventArgs) Handles Me.Startup
         ' The developer window opens in place of the list window when an argument names it.
