@@ -703,7 +703,7 @@ Public Class ItiranhyoListSakusei
                             ' the origin's own descendants are never offered as candidates.
                             If preT_ItiranhyoList.L002 = MeisaiID Then
                                 Exit Do
-                            ElseIf preT_ItiranhyoList.L002 < 400 AndAlso preT_ItiranhyoList.L002 >= 10 Then
+                            ElseIf preT_ItiranhyoList.L002 < 400 AndAlso preT_ItiranhyoList.L002 >= 10 AndAlso preT_ItiranhyoList.L002 Mod 100 >= 10 Then
                                 Select Case preT_ItiranhyoList.L002 Mod 100
                                     Case Is < 20
                                         strDisplayCode = "{0}直"
@@ -2168,7 +2168,7 @@ Tyaku:
 
             strWhere = strWhere & " AND " & strLike
 
-        Else
+        ElseIf strLike.Length > 0 Then
             strWhere = strLike
 
         End If
