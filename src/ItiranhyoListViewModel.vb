@@ -63,6 +63,11 @@ Public Class ItiranhyoListViewModel
             Return False
         Else
             Try
+                If Me._viewSource IsNot Nothing Then
+                    For Each sender In Me._viewSource
+                        RemoveHandler sender.PropertyChanged, AddressOf LinkMeisaiPropertyChanged
+                    Next
+                End If
                 Me._viewSource = ViewSource
                 Me._collectionView = CollectionViewSource.GetDefaultView(ViewSource.ToList)
                 Me._search = New SearchViewModel(Of T_ItiranhyoList)(_collectionView, AddressOf ItemMatch)
@@ -220,14 +225,14 @@ Public Class ItiranhyoListViewModel
 
     Dim intCount As Integer
     ''' <summary>
-    ''' Numbering restarts at 1 on each call, but groups already in _dicLinkGroup keep their earlier
-    ''' names. Only L005 values not seen before get new numbers.
+    ''' Numbering starts at 1 when the group map is first built and continues on later calls. Groups
+    ''' already in _dicLinkGroup keep their earlier names. Only L005 values not seen before get new numbers.
     ''' </summary>
     Public Sub GetListLinkID()
         If (Me._dicLinkGroup Is Nothing) Then
             Me._dicLinkGroup = New System.Collections.Generic.Dictionary(Of Integer, String)
+            intCount = 1
         End If
-        intCount = 1
         If Me._LinkGroupNames Is Nothing Then
             Me._LinkGroupNames = New System.Collections.ObjectModel.ObservableCollection(Of LinkGroupData)
             Me._LinkGroupNames.Clear()
