@@ -233,9 +233,9 @@ Public Class KeihiListViewModel
 
     Private Sub SekkeisyoKeihiSyukeiGokeiCal(KeihiKomokuMei As String, SekkeisyoKeihiSyukeiGokeiData As KeihiSyukeiData)
         Dim KeihiKomoku = KeihiKomokuMei
-        ' Unlike TyoseiKeihiTotal, this sum does not exclude DeleteState rows. Example: two level
+        ' Like TyoseiKeihiTotal, this sum excludes DeleteState rows. Example: two level
         ' 0 現場管理費 rows of 120 and 80 give 200.
-        Dim sekkeisyoKeihiGokei As Decimal = _viewSource.Where(Function(a) a.Level = 0).Where(Function(a) a.調整項目名 = KeihiKomoku).Sum(Function(a) a.調整総括金額)
+        Dim sekkeisyoKeihiGokei As Decimal = _viewSource.Where(Function(a) Not a.DeleteState).Where(Function(a) a.Level = 0).Where(Function(a) a.調整項目名 = KeihiKomoku).Sum(Function(a) a.調整総括金額)
         Select Case KeihiKomoku
             Case "共通仮設費率額"
                 SekkeisyoKeihiSyukeiGokeiData.共通仮設費率額 = sekkeisyoKeihiGokei
@@ -247,6 +247,14 @@ Public Class KeihiListViewModel
 
     End Sub
 
+
+    Private Sub KeihiTotalChanged()
+        OnPropertyChanged(NameOf(SekkeiKeikiTotal))
+        OnPropertyChanged(NameOf(TargetKeikiTotal))
+        OnPropertyChanged(NameOf(TyoseiKeihiTotal))
+        OnPropertyChanged(NameOf(TyoseiKeihiSagaku))
+        OnPropertyChanged(NameOf(TyoseiKeihiTargetSagaku))
+    End Sub
 
     Protected Sub OnPropertyChanged(propertyName As String)
         RaiseEvent PropertyChanged(Me, New PropertyChangedEventArgs(propertyName))
@@ -269,7 +277,7 @@ Public Class KeihiListViewModel
                 index = _nocViewSource.Count
             Else
                 If MaeniSonyu = False Then
-                    index = index + 1
+                    index = GetChildrenLastIndex(selectedItem) + 1
                 End If
             End If
 
@@ -292,16 +300,15 @@ Public Class KeihiListViewModel
                             Dim selectedIndex As Integer = selectedItem.ParentKeihiMeisai.ChildrenKeihiMeisai.IndexOf(selectedItem)
                             .ParentKeihiMeisai.ChildrenKeihiMeisai.Insert(selectedIndex, newitem)
                         Else
-                            .ParentKeihiMeisai.ChildrenKeihiMeisai.Add(newitem)
+                            Dim selectedIndex As Integer = selectedItem.ParentKeihiMeisai.ChildrenKeihiMeisai.IndexOf(selectedItem)
+                            .ParentKeihiMeisai.ChildrenKeihiMeisai.Insert(selectedIndex + 1, newitem)
                         End If
                     End With
                 Case MeisaiInsertLevel.ChildLevel
                     MaxID += 1
-                    If Not MaeniSonyu Then
-                        ' When inserting after, the child goes past the selected row's whole
-                        ' subtree.
-                        index = GetChildrenLastIndex(selectedItem) + 1
-                    End If
+                    ' The child is added as the last child, so it goes past the selected row's
+                    ' whole subtree.
+                    index = GetChildrenLastIndex(selectedItem) + 1
                     With newitem
                         .ID = MaxID
                         .ChangeKojihiID(selectedItem.工事費ID, selectedItem.工事費名)
@@ -401,6 +408,7 @@ Public Class KeihiListViewModel
                     InsertItem(Insetindex, child, intInsertLevel + 1)
                 Next
             End If
+            KeihiTotalChanged()
 
         Catch ex As Exception
             Throw
@@ -424,6 +432,7 @@ Public Class KeihiListViewModel
                 Next
             End If
             CollectionViewSourceRefresh()
+            KeihiTotalChanged()
         Catch ex As Exception
             Throw
         End Try
@@ -633,8 +642,10 @@ Public Class KeihiListViewModel
             insertIndex = _nocViewSource.IndexOf(selectedItem)
             InsertItem(insertIndex, newKeihiMeisai, selectedItem.Level)
 
-            childindex = selectedItem.GetParentChildrenMeisaiIndex
-            selectedItem.ParentKeihiMeisai.ChildrenKeihiMeisai.Insert(childindex, newKeihiMeisai)
+            If selectedItem.ParentKeihiMeisai IsNot Nothing Then
+                childindex = selectedItem.GetParentChildrenMeisaiIndex
+                selectedItem.ParentKeihiMeisai.ChildrenKeihiMeisai.Insert(childindex, newKeihiMeisai)
+            End If
 
             ' A cut is pasted once and then cleared. A copy stays available for repeated pastes.
             If CopyOrCutMode = CopyState.Cut Then
