@@ -341,12 +341,15 @@ Namespace KeihiTyosei
 				Return _TyoseiData
 			End Get
 			Set(ByVal Value As KeihiSyukeiData)
-				_TyoseiData = Value
-
 				' Removing before adding keeps one handler attached when the same object is
 				' assigned again, so each change updates the difference once.
-				RemoveHandler _TyoseiData.PropertyChanged, AddressOf TyoseiDataPropertyChange
-				AddHandler _TyoseiData.PropertyChanged, AddressOf TyoseiDataPropertyChange
+				If _TyoseiData IsNot Nothing Then
+					RemoveHandler _TyoseiData.PropertyChanged, AddressOf TyoseiDataPropertyChange
+				End If
+				_TyoseiData = Value
+				If _TyoseiData IsNot Nothing Then
+					AddHandler _TyoseiData.PropertyChanged, AddressOf TyoseiDataPropertyChange
+				End If
 				If Not SekkeiData Is Nothing AndAlso Not _TyoseiData Is Nothing Then     '設計データなしで直接入力すると、
 					KingakuAllRefresh()
 				End If
