@@ -47,7 +47,7 @@ Public Class KeihiTyoseiData
                     ' Replacing the WithEvents field moves the CollectionChanged handler to the
                     ' new collection. Building it from a list raises no CollectionChanged, so
                     ' these initial items get no new row.
-                    _KeihiCollection = New ObservableCollection(Of T_Keihi)(value)
+                    _KeihiCollection = If(value Is Nothing, New ObservableCollection(Of T_Keihi), New ObservableCollection(Of T_Keihi)(value))
                     _T_KeihiList = value
                 End If
             End If
