@@ -354,12 +354,12 @@ Namespace KeihiTyosei
                 End If
 
                 Dim 級 As Integer
-                ' The position is 1-based. A row missing from its parent's list gets IndexOf -1
-                ' and shows 0.
+                ' The position is 1-based. A row missing from its parent's non-empty list gets
+                ' IndexOf -1 and shows 0; an empty or absent list shows 1.
                 If Me.ParentKeihiMeisai.HasChildMeisai Then
                     級 = Me.ParentKeihiMeisai.ChildrenKeihiMeisai.IndexOf(Me)
                 Else
-                    級 = 1
+                    級 = 0
                 End If
                 Return 級 + 1
             End Get
