@@ -292,7 +292,7 @@ Partial Public Class T_KeihiSakusei
             dt集計値_差額.TyoseiData = dt集計値_調整金額
             lstKeihiSyukeiData.Add(dt集計値_差額)
         Else
-            Dim dt集計値_設計金額 As KeihiSyukeiData = GetKeihiSyukeiData(SekkeisyoNo, SekisanNo, -1, KingakuDataType.設計金額, tblU000_Keihi, tblU040_Keihi)
+            Dim dt集計値_設計金額 As KeihiSyukeiData = GetKeihiSyukeiData(SekkeisyoNo, SekisanNo, -1, KingakuDataType.設計金額, tblU000, tblU040)
             lstKeihiSyukeiData.Add(dt集計値_設計金額)
             Dim dt集計値_上限金額 As KeihiSyukeiData = GetKeihiSyukeiData(SekkeisyoNo, SekisanNo, -1, KingakuDataType.上限金額, tblU000_Keihi, tblU040_Keihi)
             lstKeihiSyukeiData.Add(dt集計値_上限金額)
@@ -416,6 +416,7 @@ Partial Public Class T_KeihiSakusei
                 Dim rowU040 As DataSet_Sagyo.U040Row =
                     (From row In tblU040
                      Where row.L002 = intKojihiID).FirstOrDefault
+                strT = String.Format("工事（{0}）", intRow + 1)
                 If Not rowU040 Is Nothing Then
                     If rowU040.IsM900Null OrElse String.IsNullOrEmpty(rowU040.M900) Then
                         If rowU040.IsA011Null Then
@@ -460,6 +461,7 @@ Partial Public Class T_KeihiSakusei
                 Dim rowU040 As DataSet_Sekkeisyo.T040Row =
                     (From row In tblU040
                      Where row.L002 = intKojihiID).FirstOrDefault
+                strT = String.Format("工事（{0}）", intRow + 1)
                 If Not rowU040 Is Nothing Then
                     If rowU040.IsM900Null OrElse String.IsNullOrEmpty(rowU040.M900) Then
                         If rowU040.IsA011Null Then
