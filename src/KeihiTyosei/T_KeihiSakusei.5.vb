@@ -139,7 +139,7 @@ Partial Public Class T_KeihiSakusei
     ''' </summary>
     Private Sub SekkeisyoKingakuDataSyori(ByVal tblU042 As DataSet_Sagyo.U042DataTable, ByVal dicData As Dictionary(Of String, Decimal))
         If tblU042 IsNot Nothing AndAlso dicData IsNot Nothing Then
-            For Each Key In dicData.Keys
+            For Each Key In dicData.Keys.ToList
                 Dim dr = (From drU042 In tblU042 Where drU042.A011 = Key).FirstOrDefault
                 Dim Kingaku As Decimal
                 If dr IsNot Nothing AndAlso dr.IsA010Null = False AndAlso Decimal.TryParse(dr.A010, Kingaku) Then
@@ -450,11 +450,15 @@ Partial Public Class T_KeihiSakusei
                 R40.Item("C012") = TKeihi.調整総括金額
             End If
         End If
+        Dim Tanka As Object = TKeihi.調整総括金額
+        If TKeihi.数量.HasValue Then
+            Tanka = CDbl(TKeihi.調整総括金額) / TKeihi.数量.Value
+        End If
         If R40.IsNull("C011") Then
-            R40.Item("C011") = TKeihi.調整総括金額
+            R40.Item("C011") = Tanka
         Else
-            If R40.Item("C011") <> TKeihi.調整総括金額 Then
-                R40.Item("C011") = TKeihi.調整総括金額
+            If R40.Item("C011") <> Tanka Then
+                R40.Item("C011") = Tanka
             End If
         End If
 
