@@ -693,6 +693,9 @@ Public Class KeihiTyoseiView
                 Case Else
                     TargetLevel = 2
             End Select
+            If currentitem Is Nothing Then
+                Exit Sub
+            End If
             ' Same minimum as row insert.
             If (currentitem.Level < TargetLevel) Then
                 MessageBox.Show("選択した明細のレベルには行挿入できません。", "確認")
