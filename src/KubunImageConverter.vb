@@ -31,7 +31,7 @@ Public Class KubunImageConverter : Implements IValueConverter
             ' Contains is a substring test on one joined string, so any code found inside it, e.g.
             ' "D1", gets "_32px". All other codes get "32".
             If "ABCDEHIJKBSD0D1D2D3D4D5E0E1E2E3E4E5".Contains(sokujiShiyou.Trim()) Then
-                image = h2classesResourcemanager.CreateBitmapSource(sokujiShiyou & "_32px")
+                image = h2classesResourcemanager.CreateBitmapSource(sokujiShiyou.Trim() & "_32px")
             Else
                 image = h2classesResourcemanager.CreateBitmapSource(sokujiShiyou & "32")
             End If
