@@ -67,6 +67,17 @@ Public Class NotifiableObservableCollection(Of T As System.ComponentModel.INotif
         End If
     End Sub
 
+    ' ---------------------------------------------------------------------------------
+    ' Clearing raises a Reset notification that carries no old items, so the collection
+    ' stops listening to its items here, before they are removed.
+    Protected Overrides Sub ClearItems()
+        Me.CheckReentrancy()
+        For Each item As System.ComponentModel.INotifyPropertyChanged In Me.Items
+            RemoveHandler item.PropertyChanged, AddressOf Me.OnItemPropertyChanged
+        Next item
+        MyBase.ClearItems()
+    End Sub
+
     ' --------------------------------------------------------------------
     ' Handles the "PropertyChanged" event of a collection item.  
     ' It raises a new "ItemPropertyChanged" event for the collection 
