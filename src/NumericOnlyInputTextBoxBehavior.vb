@@ -13,11 +13,13 @@ Public Class NumericOnlyInputTextBoxBehavior
 
     Public Shared ReadOnly MaxValueProperty As DependencyProperty =
         DependencyProperty.RegisterAttached("MaxValue",
-                                            GetType(Decimal), GetType(NumericOnlyInputTextBoxBehavior))
+                                            GetType(Decimal), GetType(NumericOnlyInputTextBoxBehavior),
+                                            New PropertyMetadata(Decimal.MaxValue))
 
     Public Shared ReadOnly MinValueProperty As DependencyProperty =
         DependencyProperty.RegisterAttached("MinValue",
-                                            GetType(Decimal), GetType(NumericOnlyInputTextBoxBehavior))
+                                            GetType(Decimal), GetType(NumericOnlyInputTextBoxBehavior),
+                                            New PropertyMetadata(Decimal.MinValue))
     Public Shared ReadOnly SyosuKetaProperty As DependencyProperty =
         DependencyProperty.RegisterAttached("SyosuKeta",
                                             GetType(UInt16), GetType(NumericOnlyInputTextBoxBehavior))
