@@ -1487,13 +1487,13 @@ Public Class T_ItiranhyoList
 
     Public ReadOnly Property I024 As Short
         Get
-            Return Me.GetValue(Of Short)(Me.OriginalDataRow, "I020", -1)
+            Return Me.GetValue(Of Short)(Me.OriginalDataRow, "I024", -1)
         End Get
     End Property
 
     Public ReadOnly Property I025 As Short
         Get
-            Return Me.GetValue(Of Short)(Me.OriginalDataRow, "I020", -1)
+            Return Me.GetValue(Of Short)(Me.OriginalDataRow, "I025", -1)
         End Get
     End Property
 
@@ -1870,7 +1870,7 @@ Public Class T_ItiranhyoList
 
     Public ReadOnly Property I023 As Integer
         Get
-            Return Me.GetValue(Of Short)(Me.OriginalDataRow, "I020", -1)
+            Return Me.GetValue(Of Short)(Me.OriginalDataRow, "I023", -1)
         End Get
     End Property
 
@@ -3797,7 +3797,7 @@ Public Class T_ItiranhyoList
             If Me.ParentMeisai Is Nothing Then
                 Return Me.GetValue(Of Short)(Me.OriginalDataRow, "I000", 0)
             Else
-                Dim intRet As Short = Me.ParentMeisai.I011
+                Dim intRet As Short = Me.ParentMeisai.I000
                 If intRet > 0 Then
                     Return intRet
                 End If
@@ -3811,7 +3811,7 @@ Public Class T_ItiranhyoList
             If Me.ParentMeisai Is Nothing Then
                 Return Me.GetValue(Of Short)(Me.OriginalDataRow, "I001", 0)
             Else
-                Dim intRet As Short = Me.ParentMeisai.I011
+                Dim intRet As Short = Me.ParentMeisai.I001
                 If intRet > 0 Then
                     Return intRet
                 End If
