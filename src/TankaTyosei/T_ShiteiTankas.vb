@@ -377,11 +377,11 @@ Public Class T_ShiteiTankas
             Me.NewT020Add(YomikaeA000, OldTanka, Tani)
         Else
             Dim Tanka As Decimal?
-            ' The check reads 単価 (C011) whatever Tani is, while the write below goes to the Tani
-            ' column.
-            Tanka = YomikaeRow.単価
+            ' The check reads the column selected by Tani, the same column the write below goes
+            ' to; 供用日 is read as 日, as the callers read it.
+            Tanka = YomikaeRow.TankaFromTani(If(Tani = "供用日", "日", Tani))
             If Tanka.HasValue Then
-                Tanka = YomikaeRow.単価
+                Tanka = YomikaeRow.TankaFromTani(If(Tani = "供用日", "日", Tani))
                 If Tanka.Value <> OldTanka Then
                     If OldTanka = 0 Then
                         YomikaeRow.SetTankaValue(Tani, Nothing)
