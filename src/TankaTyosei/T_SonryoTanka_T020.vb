@@ -154,6 +154,11 @@ Partial Public Class T_SonryoTanka_T020
             End If
 
 
+            If Not value.HasValue Then
+                If Not Me.T020Row.IsNull("D010") Then Me.T020Row.Item("D010") = DBNull.Value
+                Return
+            End If
+
             If Me.T020Row.IsNull("D010") OrElse Me.T020Row.Item("D010") <> value Then
                 Me.T020Row.Item("D010") = value
 
