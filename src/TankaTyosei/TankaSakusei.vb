@@ -123,13 +123,14 @@ Public Class TankaSakusei
     ''' <returns></returns>
     ''' <remarks></remarks>
     Private _dicDataAdapter As Dictionary(Of String, OleDbDataAdapter)
+    Private _dicSonryoDataAdapter As Dictionary(Of String, OleDbDataAdapter)
     Public Function GetKisoTankaData(ByVal TableName As String, ByVal 単価コード As String) As T_Tanka
         Try
             Dim da As OleDbDataAdapter
             Dim dt As DataSet_ctHyoujun.T110DataTable = New DataSet_ctHyoujun.T110DataTable
             If _dicDataAdapter Is Nothing Then _dicDataAdapter = New Dictionary(Of String, OleDbDataAdapter)
-            ' Adapters are cached by table name only, and this dictionary is shared with
-            ' GetSonryoTankaData. Each cached adapter keeps its own connection and command, so
+            ' Adapters are cached by table name only. GetSonryoTankaData keeps its own
+            ' dictionary. Each cached adapter keeps its own connection and command, so
             ' only the parameter values are reset on later calls.
             If _dicDataAdapter.ContainsKey(TableName) = True Then
                 da = _dicDataAdapter.Item(TableName)
@@ -203,9 +204,9 @@ Public Class TankaSakusei
             Dim da As OleDbDataAdapter
             Dim dt As DataSet_Sonryo.T120DataTable = New DataSet_Sonryo.T120DataTable
 
-            If _dicDataAdapter Is Nothing Then _dicDataAdapter = New Dictionary(Of String, OleDbDataAdapter)
-            If _dicDataAdapter.ContainsKey(TableName) = True Then
-                da = _dicDataAdapter.Item(TableName)
+            If _dicSonryoDataAdapter Is Nothing Then _dicSonryoDataAdapter = New Dictionary(Of String, OleDbDataAdapter)
+            If _dicSonryoDataAdapter.ContainsKey(TableName) = True Then
+                da = _dicSonryoDataAdapter.Item(TableName)
                 da.SelectCommand.Parameters(0).Value = 0
                 da.SelectCommand.Parameters(1).Value = 単価コード
                 da.Fill(dt)
@@ -225,7 +226,7 @@ Public Class TankaSakusei
                 da.SelectCommand.Parameters(1).Value = 単価コード
                 da.Fill(dt)
 
-                _dicDataAdapter.Add(TableName, da)
+                _dicSonryoDataAdapter.Add(TableName, da)
 
             End If
 
