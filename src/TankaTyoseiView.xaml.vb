@@ -319,7 +319,7 @@ Partial Public Class TankaTyoseiView
         Dim idx As Integer = e.Row.GetIndex() + 1
         Try
             If Not CType(sender, DataGrid).Items Is Nothing Then
-                Dim tmpV As ICollectionView = sender.Items
+                Dim tmpV As ItemCollection = CType(sender, DataGrid).Items
 
                 Dim n As Integer
                 n = e.Row.GetIndex() - 100
