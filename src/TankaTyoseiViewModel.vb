@@ -15,7 +15,10 @@ Public Class TankaTyoseiViewModel
             ' DataGridViewSource filters enumViewSource, so it points at the same collection and
             ' the grid reads the live items.
             enumViewSource = value
+            OnPropertyChanged("ViewSource")
             OnPropertyChanged("TotalKingaku")
+            OnPropertyChanged("Sagaku")
+            OnPropertyChanged("DataGridViewSource")
             OnPropertyChanged("TotalTyoseiKingaku")
         End Set
         Get
@@ -256,8 +259,8 @@ Public Class TankaTyoseiViewModel
 
     Public Sub New(source As IEnumerable(Of T_MeisaiForTankaTyousei))
         Me.ViewSource = New NotifiableObservableCollection(Of T_MeisaiForTankaTyousei)(source)
-        ' With this constructor the grid filters the passed sequence, not the new collection.
-        Me.enumViewSource = source
+        ' With this constructor the grid filters the new collection, so it reads the live items.
+        Me.enumViewSource = Me.ViewSource
         Me.lstSekkeisyoSyukeiVisibleDataTypeInitialize()
     End Sub
 
