@@ -58,8 +58,8 @@ Partial Public Class ItiranhyoListView
             ' The raw string is stored before parsing, so the getter returns it even when the
             ' parsing below stops part way.
             _パラメータセンター設定 = value
-            ' Any exception from here on is swallowed. Whatever was applied before it stays, and
-            ' the later steps, including the grouping flag, are skipped.
+            ' Any exception from here on is logged. Whatever was applied before it stays, and the
+            ' later steps, including the grouping flag, are skipped.
             Try
                 Dim skStringD As New SkClasses.Common.SkStringMath.SkStringData
                 Dim 明細種類を表示する As String = skStringD.Get_dicserializeValue(_パラメータセンター設定, "直工機能設定", "明細種類機能")
@@ -126,7 +126,8 @@ Partial Public Class ItiranhyoListView
                 End If
 
             Catch ex As Exception
-
+                App_Properties.myEventlog?.WriteEntry(ex.ToString, EventLogEntryType.Warning, 1, Nothing, Nothing, Nothing)
+                App_Properties.myFileLog?.Append(ex.ToString, EventLogEntryType.Warning, 1)
             End Try
         End Set
     End Property
