@@ -88,7 +88,7 @@ Public Class ItiranhyoListTests
         Dim table As New DataSet_Sekkeisyo.SekkeisyoDataTable
         Row(table, "L002", 10, "L004", 0, "A011", "直接工事費")
         Row(table, "L002", 200, "L004", 10, "A011", "x", "M032", "A011=土[カンマ]工;")
-        Dim leaf = Row(table, "L002", 300, "L004", 200, "A006", "D", "I020", 1S, "A011", "普通作業員")
+        Dim leaf = Row(table, "L002", 300, "L004", 200, "A006", "D", "I020", 1S, "I024", 0S, "I025", 0S, "A011", "普通作業員")
         Dim pkg = Row(table, "L002", 301, "L004", 200, "A006", "B", "A001", "B0K-CB1")
         Dim top = Row(table, "L002", 25, "L004", 0, "A006", "A")
 
@@ -99,6 +99,8 @@ Public Class ItiranhyoListTests
         Assert.Equal("基礎単価", it.区分名)
         Assert.Equal("D1", it.区分アイコン記号)
         Assert.Equal("労務費", it.集計区分)
+        Assert.Equal("対象にする", it.共通仮設費対象)               ' I024 and I025, not I020
+        Assert.Equal("対象にする", it.現場管理費対象)
         Dim p As New T_ItiranhyoList(pkg, True)
         Assert.Equal("施工ﾊﾟｯｹｰｼﾞ", p.区分名)
         Assert.Equal("BS", p.区分アイコン記号)

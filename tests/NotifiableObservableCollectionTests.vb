@@ -21,6 +21,8 @@ Public Class NotifiableObservableCollectionTests
         second.Change("B")
         list.Remove(first)
         first.Change("C")
+        list.Clear()
+        second.Change("D")
 
         Assert.Equal(2, seen.Count)
         Assert.Same(first, seen(0).Item)

@@ -78,6 +78,8 @@ Public Class TankaTyoseiTests
     <Fact>
     Public Sub SonryoTankaIsReadByTheRowsUnit()
         Dim sakusei As New TankaSakusei(CtsysFolder())
+        ' A base-price read of the same table first must not leave its short column list to this read.
+        sakusei.GetKisoTankaData("T120_2012", "H001")
         Dim tanka = sakusei.GetSonryoTankaData("T120_2012", "H001")
         Assert.Equal(6000D, tanka.単価)
         Assert.Equal(800D, tanka.Get単価("h"))
@@ -127,6 +129,9 @@ Public Class TankaTyoseiTests
         Assert.Equal(900D, tankas.GetSonryoTankaT020指定単価("H2", "h"))
         Assert.Equal(1000D, tankas.GetSonryoTankaT020調整前単価("H2", "h"))
         Assert.Equal("h", t020.Single(Function(r) r.A000 = "H2" & vbCr & "01").A010)
+        ' A later change with another old price updates the pre-adjustment row in the unit's column.
+        tankas.SetSonryoTankaT020指定単価("H2", 950D, 1100D, "h", item)
+        Assert.Equal(1100D, tankas.GetSonryoTankaT020調整前単価("H2", "h"))
 
         ' An existing bid price changes in place; clearing it deletes bid and pre-adjustment rows.
         tankas.SetTankaT010単価("K1", 1600D, 1450D, item)
