@@ -49,7 +49,7 @@ Module Program
     End Function
 
     ''' <summary>
-    ''' The list window's layout, in the format of the window's own start (src/_________.xaml.vb): the
+    ''' The list window's layout, in the format of the window's own start (src/ItiranhyoListView.Startup.xaml.vb): the
     ''' design, explanation and button sections. The link-setting modes get OK, 中止, リンク and コピー; the
     ''' others OK (value jump), キャンセル and 出力.
     ''' </summary>
