@@ -440,11 +440,9 @@ Public Class ItiranhyoListTreeViewModel
                     ' ChildIsCheckBoxSelected upward.
                     treeItiranhyoListTreeViewModel.UnPropertyChangedEvent = True
                 End If
-                ' A child is set only when its state differs, so unchanged branches are not walked
-                ' again.
-                If treeMember.IsCheckBoxSelected <> value Then
-                    treeMember.IsCheckBoxSelected = value
-                End If
+                ' Every child is set, even one already holding the value, so a node re-checked
+                ' below it is reached too.
+                treeMember.IsCheckBoxSelected = value
                 If treeItiranhyoListTreeViewModel IsNot Nothing Then
                     treeItiranhyoListTreeViewModel.UnPropertyChangedEvent = False
                 End If

@@ -151,6 +151,9 @@ Public Class ItiranhyoListTests
         Assert.Equal("0,110,120,301", unchecked())
         Assert.Equal(2, raised)
         Assert.Same(dic("110"), n200.ParentTreeViewModel)
+
+        root.IsCheckBoxSelected = False                                         ' 110 is already unchecked, yet 200 below it is reached
+        Assert.Equal("0,110,120,200,300,301", unchecked())
     End Sub
 
     Private Shared Function Node(l002 As Integer, l004 As Integer) As T_ItiranhyoList
