@@ -104,15 +104,15 @@ Public Class T_SonryoTanka_T120
     Public ReadOnly Property 単価 As Decimal?
         Get
             If T120Row Is Nothing Then Return Nothing
-            ' Full-width "ｈ" is matched as well as "h". "日" also reads C014, the same column as
-            ' hours. An unset or unlisted unit gives Nothing.
+            ' Full-width "ｈ" is matched as well as "h". "日" reads C015, the same column as
+            ' "供用日". An unset or unlisted unit gives Nothing.
             Select Case 設計書単位
                 Case "供用日"
                     Return If(T120Row.IsC015Null, CType(Nothing, Decimal?), T120Row.C015)
                 Case "h", "ｈ"
                     Return If(T120Row.IsC014Null, CType(Nothing, Decimal?), T120Row.C014)
                 Case "日"
-                    Return If(T120Row.IsC014Null, CType(Nothing, Decimal?), T120Row.C014)
+                    Return If(T120Row.IsC015Null, CType(Nothing, Decimal?), T120Row.C015)
                 Case Else
                     Return Nothing
             End Select

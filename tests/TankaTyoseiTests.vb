@@ -87,6 +87,9 @@ Public Class TankaTyoseiTests
         Assert.Equal(6000D, tanka.Get単価("供用日"))
         Assert.Null(tanka.Get単価("m3"))
         Assert.Null(sakusei.GetSonryoTankaData("T120_2012", "H999").Get単価("h"))
+        ' The rental-price list reads each preferred table's row by the design document's unit.
+        Dim listed = sakusei.GetSonryoTankaList("H001", "日", New List(Of YusenTankaMei) From {New YusenTankaMei With {.TableName = "T120_2012"}})
+        Assert.Equal(6000D, listed(0).単価)
     End Sub
 
     <Fact>
