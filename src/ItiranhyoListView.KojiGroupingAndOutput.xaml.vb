@@ -15,9 +15,9 @@ Partial Public Class ItiranhyoListView
     Inherits System.Windows.Window
 
     Private Sub btnKouji_Click(sender As Object, e As RoutedEventArgs)
+        Dim BeforeCursor = Mouse.OverrideCursor
         Try
             '---------------------------
-            Dim BeforeCursor = Mouse.OverrideCursor
             Mouse.OverrideCursor = Cursors.Wait
             '---------------------------
             Dim obj = New FX.DataOperator_GI
@@ -109,6 +109,8 @@ Partial Public Class ItiranhyoListView
             Mouse.OverrideCursor = BeforeCursor
             '---------------------------
         Catch ex As Exception
+            Mouse.OverrideCursor = BeforeCursor
+            _Loaded = True
             If App_Properties.myEventlog IsNot Nothing Then
                 App_Properties.myEventlog.WriteEntry(ex.ToString, EventLogEntryType.Warning, 2, Nothing, Nothing, Nothing)
             End If
@@ -505,14 +507,14 @@ Partial Public Class ItiranhyoListView
                                     cellContents = TB.Text.Replace(vbCrLf, vbCr)
                                 End If
 
-                                If String.IsNullOrEmpty(strRow) Then
+                                If colcnt = 0 Then
                                     strRow = cellContents
                                 Else
                                     strRow = strRow & vbTab & cellContents
                                 End If
                             Catch ex As Exception
                                 '結合していて列の数が足りない場合
-                                If String.IsNullOrEmpty(strRow) Then
+                                If colcnt = 0 Then
                                 Else
                                     ' When a cell cannot be read, a tab is still added (unless it
                                     ' would be the first field), so later fields stay in their
