@@ -2126,6 +2126,7 @@ Public Class ItiranhyoYobidashi
 
                     qItiran = clsItiranhyoList.ItiranListYomikomi_Sekkeisyo(sekkeisyono, sekisanno, newMeisaiNoTemp, "")
                     If qItiran.Count = 0 Then
+                        UpdateMDB排他Flag(clsItiranhyoList.DataTableName, sekkeisyono, sekisanno, data)
                         Return 0
                     End If
                     ''検索、それ以外でフィルタリング結果を移行する
@@ -2184,6 +2185,7 @@ Public Class ItiranhyoYobidashi
                     If App_Properties.myEventlog Is Nothing = False Then App_Properties.myEventlog.WriteEntry(ex.ToString, EventLogEntryType.Warning, 4)
                     If App_Properties.myFileLog Is Nothing = False Then App_Properties.myFileLog.Append(ex.ToString, EventLogEntryType.Warning, 4)
                     skDic.ValueSet(gdicPrm, "sentakuresult", ex.Message)
+                    UpdateMDB排他Flag(clsItiranhyoList.DataTableName, sekkeisyono, sekisanno, data)
                     Return 0
                 End Try
 
@@ -2332,7 +2334,10 @@ Public Class ItiranhyoYobidashi
                         WorkSekisanNo = -9999
                     End If
                     KeihiData = clsKeihiTyouseiList.GetKeihiDataList(Workgroup_Sekkeisyono, WorkSekisanNo, keihikubun, c経費区分, Workgroup_MeisaiNo, 変更項目名)
-                    If KeihiData Is Nothing Then Return 0
+                    If KeihiData Is Nothing Then
+                        If mode = "広島低入札経費調整" Then UpdateMDB排他Flag(clsKeihiTyouseiList.SekkeisyoDataTableName, Workgroup_Sekkeisyono, WorkSekisanNo, data)
+                        Return 0
+                    End If
                     KeihiData.WorkSekkeisyoNo = Workgroup_Sekkeisyono
                     '選択表示メニューは、設計書、施工単価との関連があるため、直工との差異は排除
 
@@ -2362,6 +2367,7 @@ Public Class ItiranhyoYobidashi
                     If App_Properties.myEventlog Is Nothing = False Then App_Properties.myEventlog.WriteEntry(ex.ToString, EventLogEntryType.Warning, 4)
                     If App_Properties.myFileLog Is Nothing = False Then App_Properties.myFileLog.Append(ex.ToString, EventLogEntryType.Warning, 4)
                     skDic.ValueSet(gdicPrm, "sentakuresult", ex.Message)
+                    If mode = "広島低入札経費調整" Then UpdateMDB排他Flag(clsKeihiTyouseiList.SekkeisyoDataTableName, Workgroup_Sekkeisyono, WorkSekisanNo, data)
                     Return 0
                 End Try
 
